@@ -1,0 +1,356 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class printlistcard2
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.ComboBox3 = New System.Windows.Forms.ComboBox()
+        Me.tcardno = New System.Windows.Forms.ComboBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.full_data_entryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.caragavotersdbDataSet = New DorbeDex.caragavotersdbDataSet()
+        Me.BCCcardBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PCCcardBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.HHLcardBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MEMcardBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bccdetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.pccdetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.hlldetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bccBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.pcoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.lansaniaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bccTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.bccTableAdapter()
+        Me.pcoTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.pcoTableAdapter()
+        Me.lansaniaTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.lansaniaTableAdapter()
+        Me.full_data_entryTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.full_data_entryTableAdapter()
+        Me.bccdetailsTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.bccdetailsTableAdapter()
+        Me.pccdetailsTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.pccdetailsTableAdapter()
+        Me.hlldetailsTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.hlldetailsTableAdapter()
+        Me.BCCcardTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.BCCcardTableAdapter()
+        Me.PCCcardTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.PCCcardTableAdapter()
+        Me.HHLcardTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.HHLcardTableAdapter()
+        Me.MEMcardTableAdapter = New DorbeDex.caragavotersdbDataSetTableAdapters.MEMcardTableAdapter()
+        CType(Me.full_data_entryBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.caragavotersdbDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BCCcardBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PCCcardBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HHLcardBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MEMcardBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bccdetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pccdetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.hlldetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bccBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pcoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lansaniaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.AutoSize = True
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "byrec"
+        ReportDataSource1.Value = Me.full_data_entryBindingSource
+        ReportDataSource2.Name = "bcc"
+        ReportDataSource2.Value = Me.BCCcardBindingSource
+        ReportDataSource3.Name = "pcc"
+        ReportDataSource3.Value = Me.PCCcardBindingSource
+        ReportDataSource4.Name = "LANSANIA"
+        ReportDataSource4.Value = Me.HHLcardBindingSource
+        ReportDataSource5.Name = "MEMBER"
+        ReportDataSource5.Value = Me.MEMcardBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "DorbeDex.printlistcard1.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Margin = New System.Windows.Forms.Padding(4)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.PageCountMode = Microsoft.Reporting.WinForms.PageCountMode.Estimate
+        Me.ReportViewer1.Size = New System.Drawing.Size(1096, 738)
+        Me.ReportViewer1.TabIndex = 7
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.DropDownHeight = 80
+        Me.ComboBox2.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.IntegralHeight = False
+        Me.ComboBox2.Items.AddRange(New Object() {"ALL", "NotY", "Y"})
+        Me.ComboBox2.Location = New System.Drawing.Point(595, 32)
+        Me.ComboBox2.Margin = New System.Windows.Forms.Padding(4)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(128, 25)
+        Me.ComboBox2.TabIndex = 10
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.ComboBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
+        Me.ComboBox1.DropDownHeight = 80
+        Me.ComboBox1.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.IntegralHeight = False
+        Me.ComboBox1.Location = New System.Drawing.Point(732, 32)
+        Me.ComboBox1.Margin = New System.Windows.Forms.Padding(4)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(307, 25)
+        Me.ComboBox1.TabIndex = 9
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(525, 38)
+        Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(62, 17)
+        Me.Label1.TabIndex = 8
+        Me.Label1.Text = "Filter by:"
+        Me.Label1.Visible = False
+        '
+        'ComboBox3
+        '
+        Me.ComboBox3.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.ComboBox3.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
+        Me.ComboBox3.DropDownHeight = 80
+        Me.ComboBox3.Font = New System.Drawing.Font("Arial Narrow", 8.25!)
+        Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.IntegralHeight = False
+        Me.ComboBox3.Location = New System.Drawing.Point(732, 64)
+        Me.ComboBox3.Margin = New System.Windows.Forms.Padding(4)
+        Me.ComboBox3.Name = "ComboBox3"
+        Me.ComboBox3.Size = New System.Drawing.Size(307, 25)
+        Me.ComboBox3.TabIndex = 11
+        '
+        'tcardno
+        '
+        Me.tcardno.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.tcardno.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
+        Me.tcardno.DropDownHeight = 80
+        Me.tcardno.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tcardno.FormattingEnabled = True
+        Me.tcardno.IntegralHeight = False
+        Me.tcardno.Location = New System.Drawing.Point(595, 64)
+        Me.tcardno.Margin = New System.Windows.Forms.Padding(4)
+        Me.tcardno.Name = "tcardno"
+        Me.tcardno.Size = New System.Drawing.Size(129, 25)
+        Me.tcardno.TabIndex = 9
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(514, 68)
+        Me.Label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(73, 17)
+        Me.Label2.TabIndex = 8
+        Me.Label2.Text = "Find Card:"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(452, 32)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(46, 22)
+        Me.TextBox1.TabIndex = 12
+        Me.TextBox1.Text = "1"
+        '
+        'full_data_entryBindingSource
+        '
+        Me.full_data_entryBindingSource.DataMember = "full_data_entry"
+        Me.full_data_entryBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'caragavotersdbDataSet
+        '
+        Me.caragavotersdbDataSet.DataSetName = "caragavotersdbDataSet"
+        Me.caragavotersdbDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BCCcardBindingSource
+        '
+        Me.BCCcardBindingSource.DataMember = "BCCcard"
+        Me.BCCcardBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'PCCcardBindingSource
+        '
+        Me.PCCcardBindingSource.DataMember = "PCCcard"
+        Me.PCCcardBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'HHLcardBindingSource
+        '
+        Me.HHLcardBindingSource.DataMember = "HHLcard"
+        Me.HHLcardBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'MEMcardBindingSource
+        '
+        Me.MEMcardBindingSource.DataMember = "MEMcard"
+        Me.MEMcardBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'bccdetailsBindingSource
+        '
+        Me.bccdetailsBindingSource.DataMember = "bccdetails"
+        Me.bccdetailsBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'pccdetailsBindingSource
+        '
+        Me.pccdetailsBindingSource.DataMember = "pccdetails"
+        Me.pccdetailsBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'hlldetailsBindingSource
+        '
+        Me.hlldetailsBindingSource.DataMember = "hlldetails"
+        Me.hlldetailsBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'bccBindingSource
+        '
+        Me.bccBindingSource.DataMember = "bcc"
+        Me.bccBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'pcoBindingSource
+        '
+        Me.pcoBindingSource.DataMember = "pco"
+        Me.pcoBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'lansaniaBindingSource
+        '
+        Me.lansaniaBindingSource.DataMember = "lansania"
+        Me.lansaniaBindingSource.DataSource = Me.caragavotersdbDataSet
+        '
+        'bccTableAdapter
+        '
+        Me.bccTableAdapter.ClearBeforeFill = True
+        '
+        'pcoTableAdapter
+        '
+        Me.pcoTableAdapter.ClearBeforeFill = True
+        '
+        'lansaniaTableAdapter
+        '
+        Me.lansaniaTableAdapter.ClearBeforeFill = True
+        '
+        'full_data_entryTableAdapter
+        '
+        Me.full_data_entryTableAdapter.ClearBeforeFill = True
+        '
+        'bccdetailsTableAdapter
+        '
+        Me.bccdetailsTableAdapter.ClearBeforeFill = True
+        '
+        'pccdetailsTableAdapter
+        '
+        Me.pccdetailsTableAdapter.ClearBeforeFill = True
+        '
+        'hlldetailsTableAdapter
+        '
+        Me.hlldetailsTableAdapter.ClearBeforeFill = True
+        '
+        'BCCcardTableAdapter
+        '
+        Me.BCCcardTableAdapter.ClearBeforeFill = True
+        '
+        'PCCcardTableAdapter
+        '
+        Me.PCCcardTableAdapter.ClearBeforeFill = True
+        '
+        'HHLcardTableAdapter
+        '
+        Me.HHLcardTableAdapter.ClearBeforeFill = True
+        '
+        'MEMcardTableAdapter
+        '
+        Me.MEMcardTableAdapter.ClearBeforeFill = True
+        '
+        'printlistcard2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1096, 738)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.ComboBox2)
+        Me.Controls.Add(Me.tcardno)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ComboBox3)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "printlistcard2"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "With Cards"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.full_data_entryBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.caragavotersdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BCCcardBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PCCcardBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HHLcardBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MEMcardBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bccdetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pccdetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.hlldetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bccBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pcoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lansaniaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents caragavotersdbDataSet As DorbeDex.caragavotersdbDataSet
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents bccBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents pcoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents lansaniaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents bccTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.bccTableAdapter
+    Friend WithEvents pcoTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.pcoTableAdapter
+    Friend WithEvents lansaniaTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.lansaniaTableAdapter
+    Friend WithEvents full_data_entryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents full_data_entryTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.full_data_entryTableAdapter
+    Friend WithEvents bccdetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents pccdetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents hlldetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents bccdetailsTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.bccdetailsTableAdapter
+    Friend WithEvents pccdetailsTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.pccdetailsTableAdapter
+    Friend WithEvents hlldetailsTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.hlldetailsTableAdapter
+    Friend WithEvents BCCcardBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PCCcardBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BCCcardTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.BCCcardTableAdapter
+    Friend WithEvents PCCcardTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.PCCcardTableAdapter
+    Friend WithEvents HHLcardBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents HHLcardTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.HHLcardTableAdapter
+    Friend WithEvents MEMcardBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MEMcardTableAdapter As DorbeDex.caragavotersdbDataSetTableAdapters.MEMcardTableAdapter
+    Friend WithEvents tcardno As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+End Class
