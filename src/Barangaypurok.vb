@@ -18,7 +18,7 @@ Public Class barangaypurok
     Dim conn As MySqlConnection
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     Private Sub hhldata_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         conn.Close()
@@ -80,7 +80,7 @@ Public Class barangaypurok
 
     Private Sub conns()
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
             conn.Open()
         Catch ex As Exception
             ' End stops the whole program at once.

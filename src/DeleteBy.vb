@@ -22,7 +22,7 @@ Public Class DeleteBy
     Dim dr As MySqlDataReader
 
 
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=app_user;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     ''' <summary>
     ''' Each call replaces the conn field with a new open connection. If opening fails it shows a
@@ -31,7 +31,7 @@ Public Class DeleteBy
     ''' </summary>
     Private Sub conns()
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=app_user;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
             conn.Open()
 
         Catch ex As Exception

@@ -35,7 +35,7 @@ Public Class LoginForm1
     End Sub
     Private Sub conns()
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=<db-user>;password=<db-password>;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
             conn.Open()
 
         Catch ex As Exception

@@ -14,13 +14,13 @@ Public Class MasterlistandOldList
     Dim conn As MySqlConnection
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
-    Private connectionString As New MySqlConnection("server=10.10.0.6;user id=db_user;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     Private Sub conns()
 
 
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=db_user;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
             conn.Open()
         Catch ex As Exception

@@ -16,7 +16,7 @@ Public Class PrintData
     Private conn As MySql.Data.MySqlClient.MySqlConnection
     Private cmd As MySql.Data.MySqlClient.MySqlCommand
     Private dr As MySql.Data.MySqlClient.MySqlDataReader
-    Private connectionString As New MySql.Data.MySqlClient.MySqlConnection("server=10.10.0.6;user id=dbuser;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.caragavotersdbConnectionString)
 #End Region
 
 

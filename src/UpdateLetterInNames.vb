@@ -12,8 +12,8 @@ Public Class UpdateLetterInNames
     Dim table As New DataTable
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
-    Dim connStrr As String = "server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706"
-    Dim connectionString As MySqlConnection = New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connStrr As String = My.Settings.caragavotersdbConnectionString
+    Dim connectionString As MySqlConnection = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     Private Sub UpdateLetterInNames_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "0"
@@ -244,7 +244,7 @@ Public Class UpdateLetterInNames
             ' Each row opens and closes its own connection with no transaction. A failure midway
             ' leaves the earlier rows already updated.
             connsel.conns()
-            Dim sCommand As New MySqlCommand("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706", conn1)
+            Dim sCommand As New MySqlCommand(My.Settings.caragavotersdbConnectionString, conn1)
             sCommand.CommandText = "update pco SET number = @number WHERE names = @names AND barangay = @barangay"
             ' Cells(6) is the "VN" number and Cells(0) the name, following the column order of the
             ' lower grid's SELECT.

@@ -129,12 +129,12 @@ Partial Public Class databypurok
     ''' reader can be open per connection at a time.
     ''' </summary>
     Dim dr As MySqlDataReader
-    Private connStrr As String = "server=10.10.0.6;user id=app_user;password=YOUR_PASSWORD;database=caragavotersdb;port=3706"
+    Private connStrr As String = My.Settings.caragavotersdbConnectionString
     ''' <summary>
     ''' Built from the same text as connStrr; an edit to one setting must be copied to the other, or
     ''' the two will open different databases.
     ''' </summary>
-    Private connectionString As New MySqlConnection("server=10.10.0.6;user id=app_user;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     ''' <summary>
     ''' InitializeComponent must run first; until it does, every WithEvents control field is

@@ -10,14 +10,14 @@ Module databypurokCode
     Private sRecord_Count As Integer
     Private conn As New MySqlConnection()
     Private cmd As New MySqlCommand
-    Private connectionString As New MySqlConnection("server=10.10.0.10;user id=YOUR_USER;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     Private dr As MySqlDataReader
 
     ''' <summary>
     ''' Each call replaces conn with a new, opened connection, and the caller must close it.
     ''' </summary>
     Private Sub conns()
-        conn = New MySqlConnection("server=10.10.0.10;user id=YOUR_USER;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+        conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub
 

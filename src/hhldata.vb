@@ -16,7 +16,7 @@ Public Class hhldata
     Private sRecord_Count As Integer
     Private cmd As New MySqlCommand
     Private dr As MySqlDataReader
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
 
     Private Sub hhldata_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

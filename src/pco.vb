@@ -16,7 +16,7 @@ Public Class pco
     Dim pagingDS2 As DataSet
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     Private Sub hhldata_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         conclos()
     End Sub

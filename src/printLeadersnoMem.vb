@@ -11,7 +11,7 @@ Public Class printLeadersnoMem
     Dim conn As MySqlConnection
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
-    Private connectionString As New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     Private Sub printLeadersnoMem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
@@ -22,7 +22,7 @@ Public Class printLeadersnoMem
     ''' </summary>
     Private Sub conns()
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
             conn.Open()
         Catch ex As Exception

@@ -13,7 +13,7 @@ Public Class printNotRecruits
     Dim pagingAdapter As MySqlDataAdapter
     Dim pagingDS, pagingDS2 As DataSet
     Dim sRecord_Count As Integer
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     Private conn As MySqlConnection
     Private cmd As MySqlCommand
     Private dr As MySqlDataReader
@@ -23,7 +23,7 @@ Public Class printNotRecruits
     End Sub
     Private Sub conns()
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
             conn.Open()
 

@@ -13,7 +13,7 @@ Public Class printlistcard2
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
 
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     Private Sub printdetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' All four card tables are filled unfiltered before the report refresh, because the report

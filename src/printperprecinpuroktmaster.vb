@@ -1,6 +1,6 @@
 Imports MySql.Data.MySqlClient
 Public Class printperprecinpuroktmaster
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=YOUR_DB_USER;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
     ''' Only barangays and puroks load here. Precincts load once a barangay or purok is chosen.
     ''' </summary>

@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 Public Class printperprecint
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=appuser;password=<password>;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     Private Sub printperprecint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         selectbargy2()

@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 ''' Lists barangays, then the precincts in the chosen one, and shows the master list for that pair.
 ''' </summary>
 Public Class printperprecintmaster
-    Private connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
     Private Sub printperprecint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         selectbargy2()

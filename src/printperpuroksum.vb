@@ -16,13 +16,13 @@ Public Class printperpuroksum
     Dim cmd As MySqlCommand = New MySqlCommand
     Private dr As MySqlDataReader
     Private table As New DataTable
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=<password>;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
     ''' Each call replaces conn with a newly opened connection; the caller closes and disposes it.
     ''' </summary>
     Private Sub conns()
         Try
-            conn = New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=<password>;database=caragavotersdb;port=3706")
+            conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
             conn.Open()
 
         Catch ex As Exception

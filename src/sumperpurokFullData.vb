@@ -16,14 +16,14 @@ Public Module sumperpurokFullData
     Private pagingDS As New DataSet, pagingDS2 As New DataSet
     Private conn As New MySqlConnection
     Private cmd As New MySqlCommand
-    Private connectionString As New MySqlConnection("server=10.10.0.6;user id=dbuser;password=<password>;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
     ''' Builds and opens a new connection on every call, replacing whatever conn held. Each step
     ''' must close and dispose it before the next step calls this again. Open throws when the
     ''' server cannot be reached, and the calling step's Catch then leaves its field unchanged.
     ''' </summary>
     Private Sub conns()
-        conn = New MySqlConnection("server=10.10.0.6;user id=dbuser;password=<password>;database=caragavotersdb;port=3706")
+        conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub
 

@@ -18,13 +18,13 @@ Module sumperpurokFullDataEntry
     Private conn As New MySqlConnection
     Private cmd As New MySqlCommand
     Private dr As MySqlDataReader
-    Private connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+    Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
     ''' Opens a new connection and stores it in the shared conn field. Each fill method opens its
     ''' own connection here and closes it before the chained call opens the next one.
     ''' </summary>
     Private Sub conns()
-        conn = New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_PASSWORD;database=caragavotersdb;port=3706")
+        conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub
     ''' <summary>

@@ -13,9 +13,10 @@ Public Class updatemasterlist
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
     Dim scrollVal As Integer
+    Dim int As Integer
     Dim pagingAdapter As MySqlDataAdapter
     Dim pagingDS, pagingDS2 As DataSet
-    Dim connectionString As New MySqlConnection("server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706")
+    Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
     ''' ClearAllPools drops the pooled physical connections for every connection string in the
     ''' process, not only the ones this form used.
@@ -56,7 +57,7 @@ Public Class updatemasterlist
             Dim sCon As New MySqlConnection
             Dim sComand As New MySqlCommand
 
-            sCon.ConnectionString = "server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706"
+            sCon.ConnectionString = My.Settings.caragavotersdbConnectionString
             sComand.CommandText = "INSERT INTO bccofpcc (pccidno, bccname) VALUES (@d1,@d2)"
 
             sComand.Parameters.Add("@d1", MySqlDbType.VarChar)
@@ -85,7 +86,7 @@ Public Class updatemasterlist
             Dim sCon As New MySqlConnection
             Dim sComand As New MySqlCommand
 
-            sCon.ConnectionString = "server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706"
+            sCon.ConnectionString = My.Settings.caragavotersdbConnectionString
             ' vbarangay and vprecintno come from ComboBox1 and TextBox1, so every inserted row
             ' gets the same two values.
             sComand.CommandText = "INSERT INTO masterlist2 (vno, vlegend, vname, vaddress, vbarangay, vprecintno) VALUES (@d1,@d2,@d3,@d4,@d5,@d6)"
@@ -265,7 +266,7 @@ Public Class updatemasterlist
         For int = 0 To DataGridView1.Rows.Count() - 1
 
             connsel.conns()
-            Dim cmd2 = New MySqlCommand("server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706", connsel.conn1)
+            Dim cmd2 = New MySqlCommand(My.Settings.caragavotersdbConnectionString, connsel.conn1)
             ' The row is matched on both pccidno and bccname. If the BCC cell was edited in the
             ' grid, the row no longer matches and nothing is updated.
             cmd2.CommandText = "update bccofpcc SET bccbrgy = @bccbrgy, bccpurok = @bccpurok WHERE pccidno = @pccidno AND bccname = @bccname"
@@ -283,7 +284,7 @@ Public Class updatemasterlist
         For int = 0 To DataGridView1.Rows.Count() - 1
 
             connsel.conns()
-            Dim cmd2 = New MySqlCommand("server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706", connsel.conn1)
+            Dim cmd2 = New MySqlCommand(My.Settings.caragavotersdbConnectionString, connsel.conn1)
             ' The row is matched on the number cell together with the barangay chosen in
             ' ComboBox1. The same number in another barangay is left alone.
             cmd2.CommandText = "update full_data_nametes1 SET name = @name WHERE number = @number AND barangay = @barangay"
@@ -310,7 +311,7 @@ Public Class updatemasterlist
                 Else
                     Dim sCon As New MySqlConnection
                     Dim sComand As New MySqlCommand
-                    sCon.ConnectionString = "server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706"
+                    sCon.ConnectionString = My.Settings.caragavotersdbConnectionString
                     sComand.CommandText = "INSERT INTO full_data_nametes1 ( number, name, address, birthday, Gender, precinct_number, barangay) VALUES (@d1,@d2,@d3,@d4,@d5,@d6,@d7)"
 
                     sComand.Parameters.Add("@d1", MySqlDbType.VarChar)
@@ -359,7 +360,7 @@ Public Class updatemasterlist
 
                 If dr.Read Then
                     dr.Close()
-                    Dim cmd2 = New MySqlCommand("server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706", connsel.conn1)
+                    Dim cmd2 = New MySqlCommand(My.Settings.caragavotersdbConnectionString, connsel.conn1)
                     ' The match is on exact vname, so every masterlist2 row with that name
                     ' receives the same precinct from TextBox1.
                     cmd2.CommandText = "update masterlist2 set vprecintno=@vprecintno where vname = @vname"
@@ -404,7 +405,7 @@ Public Class updatemasterlist
 
                 If dr.Read Then
                     dr.Close()
-                    Dim cmd2 = New MySqlCommand("server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706", connsel.conn1)
+                    Dim cmd2 = New MySqlCommand(My.Settings.caragavotersdbConnectionString, connsel.conn1)
                     cmd2.CommandText = "update full_data set address=@address,birthday=@birthday,Gender=@Gender,precinct_number=@precinct_number where name=@name"
                     cmd2.Parameters.AddWithValue("@address", DataGridView1.Rows(int).Cells(2).Value)
                     cmd2.Parameters.AddWithValue("@birthday", DataGridView1.Rows(int).Cells(3).Value)
@@ -432,7 +433,7 @@ Public Class updatemasterlist
 
             Dim sCon As New MySqlConnection
             Dim sComand As New MySqlCommand
-            sCon.ConnectionString = "server=10.10.0.6;user id=corpadmin;password=YOUR_DB_PASSWORD;database=caragavotersdb;port=3706"
+            sCon.ConnectionString = My.Settings.caragavotersdbConnectionString
             sComand.CommandText = "INSERT INTO full_data (name, address, birthday, Gender, precinct_number, barangay, number) VALUES (@d1,@d2,@d3,@d4,@d5,@d6,@d7)"
 
             sComand.Parameters.Add("@d1", MySqlDbType.VarChar)

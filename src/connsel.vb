@@ -1,0 +1,45 @@
+Imports System.IO
+
+Module connsel
+
+    Public conn1 As MySqlConnection
+
+    Public Sub conns()
+        Try
+            conn1 = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
+            conn1.Open()
+        Catch ex As Exception
+            MessageBox.Show("Please Close to finish update 5 seconds & Open the program again. Or contact the programmer", "lansania no connection", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End
+        End Try
+    End Sub
+
+    Public Sub conclos()
+        Try
+            conn1.Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    'writes a full SQL dump of the database, one file a run, into the backup folder setting
+    Public Sub sqlbackuperclik()
+        Dim csb As New MySqlConnectionStringBuilder(My.Settings.caragavotersdbConnectionString)
+        Directory.CreateDirectory(My.Settings.backupFolder)
+        Dim file As String = Path.Combine(My.Settings.backupFolder, csb.Database & "_" & Now.ToString("yyyyMMdd_HHmmss") & ".sql")
+        Dim p As New ProcessStartInfo("mysqldump", String.Format("--host={0} --port={1} --user={2} --password={3} --result-file=""{4}"" {5}", csb.Server, csb.Port, csb.UserID, csb.Password, file, csb.Database))
+        p.UseShellExecute = False
+        p.CreateNoWindow = True
+        Process.Start(p).WaitForExit()
+    End Sub
+
+    'keyed encoding of a password as stored in elusersdb.elpass: each character moved by the key
+    Public Function Encryptel(text As String, key As Integer) As String
+        Dim result As String = ""
+        For Each c As Char In text
+            result &= ChrW(AscW(c) + key)
+        Next
+        Return result
+    End Function
+
+End Module

@@ -1,0 +1,88 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test's body as the program runs its screens: on an STA thread of its own (so the forms'
+''' default instances are new for each test), against an emptied test database, closing each
+''' message box that the body raises and keeping its text in Messages.
+''' </summary>
+Public Module Ui
+
+    Public ReadOnly TestDatabase As String = Configuration.ConfigurationManager.ConnectionStrings("caragavotersdb_test").ConnectionString
+    Public Messages As New List(Of String)
+    ''' <summary>The button that closes a question box (Yes, No, OK, Cancel).</summary>
+    Public Answer As DialogResult = DialogResult.Yes
+
+    Public Sub Run(body As Action)
+        DorbeDex.My.MySettings.Default("caragavotersdbConnectionString") = TestDatabase
+        DorbeDex.My.MySettings.Default("backupFolder") = IO.Path.Combine(IO.Path.GetTempPath(), "dorbedex_test_backup")
+        Reset()
+        Messages.Clear()
+        Answer = DialogResult.Yes
+        Dim err As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler timer.Tick, AddressOf CloseMessageBoxes
+                timer.Start()
+                Try
+                    body()
+                Catch ex As Exception
+                    err = ex
+                End Try
+                timer.Stop()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                    f.Dispose()
+                Next
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the test's screen did not return")
+        If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
+    End Sub
+
+    Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Messages.Add(CStr(text?.GetValue(f)))
+            Dim buttons = f.Controls.OfType(Of Button)().ToList()
+            Dim pick = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer.ToString())
+            If pick Is Nothing Then pick = buttons.First()
+            pick.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Deletes every row of every table of the test database.</summary>
+    Public Sub Reset()
+        Using c = Open()
+            Dim tables As New List(Of String)
+            Using r = New MySqlCommand("SELECT table_name FROM information_schema.tables WHERE table_schema = DATABASE()", c).ExecuteReader()
+                While r.Read()
+                    tables.Add(r.GetString(0))
+                End While
+            End Using
+            For Each t In tables
+                Call New MySqlCommand("TRUNCATE TABLE `" & t & "`", c).ExecuteNonQuery()
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Runs sql on the test database, its values given as @p0, @p1, ...</summary>
+    Public Function Sql(text As String, ParamArray values() As Object) As Object
+        Using c = Open()
+            Dim cmd As New MySqlCommand(text, c)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Function Open() As MySqlConnection
+        Dim c As New MySqlConnection(TestDatabase)
+        c.Open()
+        Return c
+    End Function
+End Module
