@@ -34,4 +34,8 @@ Public Class Dashboard
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         barangaypurok.Show()
     End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        DataEntry.Show()
+    End Sub
 End Class

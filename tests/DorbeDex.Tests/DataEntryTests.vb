@@ -1,0 +1,43 @@
+Imports DorbeDex.My
+
+Public Class DataEntryTests
+
+    'a barangay B1 with purok P1, its voter JUAN, its LANSANIA LEADER and an entered member MARIA
+    Private Shared Function Open() As DorbeDex.DataEntry
+        Sql("INSERT INTO purok (purok, barangay) VALUES ('P1', 'B1')")
+        Sql("INSERT INTO full_data (number, name, address, birthday, Gender, precinct_number, barangay, municipality, province) VALUES (7, 'JUAN', 'P1', '1990-01-02', 'M', '0001A', 'B1', 'TOWN', 'PROV')")
+        Sql("INSERT INTO lansania (names, barangay) VALUES ('LEADER', 'B1')")
+        Sql("INSERT INTO full_data_entry (name, barangay, address) VALUES ('MARIA', 'B1', 'P1')")
+        Dim f = MyProject.Forms.DataEntry
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SaveAddsTheMasterListRowWithItsLeader()
+        Run(Sub()
+                Dim f = Open()
+                f.names.Text = "JUAN"
+                f.votemj.SelectedIndex = 0
+                f.cardno.Text = "C1"
+                f.Button1.PerformClick()
+                Assert.Equal("7|JUAN|P1|1990-01-02|M|0001A|B1|TOWN|PROV|SOLID|LEADER|C1", Sql("SELECT CONCAT_WS('|', number, name, address, birthday, Gender, precinct_number, barangay, municipality, province, statusv, pco, cardno) FROM full_data_entry WHERE name = 'JUAN'"))
+                Assert.Equal(2, f.DataGridView1.Rows.Count)
+                Assert.Equal("2", MyProject.Forms.Dashboard.Label2.Text)
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData("", "Please Check Input")>
+    <InlineData("MARIA", "NAME ALREADY IN Data Entry")>
+    <InlineData("PEDRO", "Name Not in Master List")>
+    Public Sub SaveIsRefused(name As String, message As String)
+        Run(Sub()
+                Dim f = Open()
+                f.names.Text = name
+                f.Button1.PerformClick()
+                Assert.Equal({message}, Messages)
+                Assert.Equal(1L, Sql("SELECT COUNT(*) FROM full_data_entry"))
+            End Sub)
+    End Sub
+End Class
