@@ -29,6 +29,9 @@ Public Class LoginTests
                 Assert.Equal(visible, String.Join(" ", shown))
                 Assert.Equal(role = "a0", d.TextBox1.Visible)
                 Assert.Equal("now", Sql("SELECT lastlogin FROM elusersdb WHERE eluser = 'clerk'"))
+                Dim loginForm = MyProject.Forms.LoginForm1
+                d.Close()
+                Assert.True(loginForm.IsDisposed)
             End Sub)
     End Sub
 
