@@ -6,7 +6,7 @@ Partial Public Class caragavotersdbDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddDataTable1Row( _
+        Public Overloads Function AddDataTable1Row( _
                     ByVal name As String,  _
                     ByVal address As String,  _
                     ByVal birthday As String,  _
