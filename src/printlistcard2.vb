@@ -62,11 +62,10 @@ Public Class printlistcard2
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' Every area and status filter also passes TextBox1.Text, which starts as "1".
-        Me.HHLcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.HHLcard, ComboBox1.Text, TextBox1.Text)
-        Me.BCCcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.BCCcard, ComboBox1.Text, TextBox1.Text)
-        Me.PCCcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.PCCcard, ComboBox1.Text, TextBox1.Text)
-        Me.MEMcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.MEMcard, ComboBox1.Text, TextBox1.Text)
+        Me.HHLcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.HHLcard, ComboBox1.Text)
+        Me.BCCcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.BCCcard, ComboBox1.Text)
+        Me.PCCcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.PCCcard, ComboBox1.Text)
+        Me.MEMcardTableAdapter.FillByBarangay(Me.caragavotersdbDataSet.MEMcard, ComboBox1.Text)
 
         Me.ReportViewer1.RefreshReport()
     End Sub
@@ -76,18 +75,18 @@ Public Class printlistcard2
         ' "NotY" and "Y" narrow the selected area by printed status. "ALL" or any other text
         ' reloads every card unfiltered.
         If ComboBox2.Text = "NotY" Then
-            Me.HHLcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.HHLcard, ComboBox1.Text, TextBox1.Text)
-            Me.BCCcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.BCCcard, ComboBox1.Text, TextBox1.Text)
-            Me.PCCcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.PCCcard, ComboBox1.Text, TextBox1.Text)
-            Me.MEMcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.MEMcard, ComboBox1.Text, TextBox1.Text)
+            Me.HHLcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.HHLcard, ComboBox1.Text)
+            Me.BCCcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.BCCcard, ComboBox1.Text)
+            Me.PCCcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.PCCcard, ComboBox1.Text)
+            Me.MEMcardTableAdapter.FillByBrgyNotPrinted(Me.caragavotersdbDataSet.MEMcard, ComboBox1.Text)
 
             Me.ReportViewer1.RefreshReport()
 
         ElseIf ComboBox2.Text = "Y" Then
-            Me.HHLcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.HHLcard, ComboBox1.Text, TextBox1.Text)
-            Me.BCCcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.BCCcard, ComboBox1.Text, TextBox1.Text)
-            Me.PCCcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.PCCcard, ComboBox1.Text, TextBox1.Text)
-            Me.MEMcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.MEMcard, ComboBox1.Text, TextBox1.Text)
+            Me.HHLcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.HHLcard, ComboBox1.Text)
+            Me.BCCcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.BCCcard, ComboBox1.Text)
+            Me.PCCcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.PCCcard, ComboBox1.Text)
+            Me.MEMcardTableAdapter.FillByBrgyPrinted(Me.caragavotersdbDataSet.MEMcard, ComboBox1.Text)
 
             Me.ReportViewer1.RefreshReport()
 

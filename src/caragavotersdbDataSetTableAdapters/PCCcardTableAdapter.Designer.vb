@@ -146,7 +146,7 @@ Namespace caragavotersdbDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New MySql.Data.MySqlClient.MySqlCommand(3) {}
+            Me._commandCollection = New MySql.Data.MySqlClient.MySqlCommand(5) {}
             Me._commandCollection(0) = New MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT idcardrecor.cardno, idcardrecor.pccidno, pco.names, pco.purok, pco.barang"& _ 
@@ -197,6 +197,30 @@ Namespace caragavotersdbDataSetTableAdapters
             param1.IsNullable = true
             param1.SourceColumn = "barangay"
             Me._commandCollection(3).Parameters.Add(param1)
+            Me._commandCollection(4) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+            Me._commandCollection(4).Connection = Me.Connection
+            Me._commandCollection(4).CommandText = "SELECT idcardrecor.cardno, idcardrecor.pccidno, pco.names, pco.purok, pco.barangay, pco.precint FROM idcardrecor INNER JOIN pco ON idcardrecor.pccidno = pco.id WHERE (pco.names LIKE CONCAT('%', @Param1, '%'))"
+            Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
+            param1 = New Global.MySql.Data.MySqlClient.MySqlParameter()
+            param1.ParameterName = "@Param1"
+            param1.DbType = Global.System.Data.DbType.[String]
+            param1.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param1.Size = 255
+            param1.IsNullable = true
+            param1.SourceColumn = "names"
+            Me._commandCollection(4).Parameters.Add(param1)
+            Me._commandCollection(5) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+            Me._commandCollection(5).Connection = Me.Connection
+            Me._commandCollection(5).CommandText = "SELECT idcardrecor.cardno, idcardrecor.pccidno, pco.names, pco.purok, pco.barangay, pco.precint FROM idcardrecor INNER JOIN pco ON idcardrecor.pccidno = pco.id WHERE (idcardrecor.cardno = @Param1)"
+            Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
+            param1 = New Global.MySql.Data.MySqlClient.MySqlParameter()
+            param1.ParameterName = "@Param1"
+            param1.DbType = Global.System.Data.DbType.[String]
+            param1.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+            param1.Size = 255
+            param1.IsNullable = true
+            param1.SourceColumn = "cardno"
+            Me._commandCollection(5).Parameters.Add(param1)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -323,6 +347,42 @@ Namespace caragavotersdbDataSetTableAdapters
             Dim dataTable As caragavotersdbDataSet.PCCcardDataTable = New caragavotersdbDataSet.PCCcardDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByName(ByVal dataTable As caragavotersdbDataSet.PCCcardDataTable, ByVal Param1 As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(4)
+            If (Param1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Param1")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Param1,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByCardNo(ByVal dataTable As caragavotersdbDataSet.PCCcardDataTable, ByVal Param1 As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(5)
+            If (Param1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Param1")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Param1,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
         End Function
     End Class
     

@@ -27,4 +27,32 @@ Public Class DataSetTests
                 Assert.Equal(0, ta.FillByHHLbrgyandpurok(t, "B1", "P2"))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CardFillsFindByNameAndByCardNumber()
+        Run(Sub()
+                Sql("INSERT INTO bcc (names) VALUES ('BCC DELA CRUZ'), ('BCC OTHER')")
+                Sql("INSERT INTO pco (names) VALUES ('PCC DELA CRUZ'), ('PCC OTHER')")
+                Sql("INSERT INTO lansania (names) VALUES ('HHL DELA CRUZ'), ('HHL OTHER')")
+                Sql("INSERT INTO full_data_entry (name) VALUES ('MEM DELA CRUZ'), ('MEM OTHER')")
+                Sql("INSERT INTO idcardrecor (cardno, bccidno) VALUES ('B1', 1), ('B2', 2)")
+                Sql("INSERT INTO idcardrecor (cardno, pccidno) VALUES ('P1', 1), ('P2', 2)")
+                Sql("INSERT INTO idcardrecor (cardno, hhlidno) VALUES ('H1', 1), ('H2', 2)")
+                Sql("INSERT INTO idcardrecor (cardno, memidno) VALUES ('M1', 1), ('M2', 2)")
+                Dim ds As New caragavotersdbDataSet()
+                Dim bcc As New BCCcardTableAdapter(), pcc As New PCCcardTableAdapter()
+                Dim hhl As New HHLcardTableAdapter(), mem As New MEMcardTableAdapter()
+                Dim only = Function(t As DataTable, col As String) t.Rows.Cast(Of DataRow)().Single()(col)
+                bcc.FillByName(ds.BCCcard, "DELA")
+                pcc.FillByName(ds.PCCcard, "DELA")
+                hhl.FillByName(ds.HHLcard, "DELA")
+                mem.FillByName(ds.MEMcard, "DELA")
+                Assert.Equal({"B1", "P1", "H1", "M1"}, {only(ds.BCCcard, "cardno"), only(ds.PCCcard, "cardno"), only(ds.HHLcard, "cardno"), only(ds.MEMcard, "cardno")})
+                bcc.FillByCardno(ds.BCCcard, "B2")
+                pcc.FillByCardNo(ds.PCCcard, "P2")
+                hhl.FillByCardNo(ds.HHLcard, "H2")
+                mem.FillByCardNo(ds.MEMcard, "M2")
+                Assert.Equal({"BCC OTHER", "PCC OTHER", "HHL OTHER", "MEM OTHER"}, {only(ds.BCCcard, "names"), only(ds.PCCcard, "names"), only(ds.HHLcard, "names"), only(ds.MEMcard, "name")})
+            End Sub)
+    End Sub
 End Class
