@@ -154,8 +154,8 @@ Namespace caragavotersdbDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(2) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT full_data.name, lansania.names, lansania.purok, lansania.barangay, full_data.birthday, h" & _ 
-                "hl.precint, lansania.cardno, lansania.status"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     full_data INNER J"& _ 
+            Me._commandCollection(0).CommandText = "SELECT full_data.name, lansania.names, lansania.purok, lansania.barangay, full_data.birthday, " & _ 
+                "lansania.precint, lansania.cardno, lansania.status"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     full_data INNER J"& _ 
                 "OIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  lansania ON full_data.name = lansania.names"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  (lansania.na"& _ 
                 "mes LIKE full_data.name)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -182,8 +182,8 @@ Namespace caragavotersdbDataSetTableAdapters
             Me._commandCollection(1).Parameters.Add(param)
             Me._commandCollection(2) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT full_data.name, lansania.names, lansania.purok, lansania.barangay, full_data.birthday, h"& _ 
-                "hl.precint, lansania.cardno, lansania.status"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     full_data INNER J"& _ 
+            Me._commandCollection(2).CommandText = "SELECT full_data.name, lansania.names, lansania.purok, lansania.barangay, full_data.birthday, "& _ 
+                "lansania.precint, lansania.cardno, lansania.status"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     full_data INNER J"& _ 
                 "OIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  lansania ON full_data.name = lansania.names"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  (lansania.st"& _ 
                 "atus = @Param1)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY lansania.names"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text

@@ -55,4 +55,21 @@ Public Class DataSetTests
                 Assert.Equal({"BCC OTHER", "PCC OTHER", "HHL OTHER", "MEM OTHER"}, {only(ds.BCCcard, "names"), only(ds.PCCcard, "names"), only(ds.HHLcard, "names"), only(ds.MEMcard, "name")})
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HlldetailsFillsReadLansaniaPrecinct()
+        Run(Sub()
+                Sql("INSERT INTO full_data (name, birthday) VALUES ('HHL ONE', '1990'), ('HHL TWO', '1991')")
+                Sql("INSERT INTO lansania (names, barangay, precint, status, cardno) VALUES ('HHL ONE', 'B1', '0001A', 'ACTIVE', 'C1'), ('HHL TWO', 'B2', '0002A', 'OUT', 'C2')")
+                Dim ds As New caragavotersdbDataSet() With {.EnforceConstraints = False}
+                Dim ta As New hlldetailsTableAdapter()
+                Dim t = ds.hlldetails
+                Assert.Equal(2, ta.Fillhhldetails(t))
+                Assert.Equal("0001A", t.Select("names = 'HHL ONE'").Single()("precint"))
+                ta.FillByStatus(t, "OUT")
+                Assert.Equal("0002A", t.Rows.Cast(Of DataRow)().Single()("precint"))
+                ta.FillByprecintBrgy(t, "0001A", "B1")
+                Assert.Equal("C1", t.Rows.Cast(Of DataRow)().Single()("cardno"))
+            End Sub)
+    End Sub
 End Class
