@@ -34,4 +34,12 @@ Public Class Dashboard
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         barangaypurok.Show()
     End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        updatemasterlist.Show()
+    End Sub
+
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        selectmasterlist.Show()
+    End Sub
 End Class

@@ -17,6 +17,11 @@ Public Class UpdateLetterInNames
 
     Private Sub UpdateLetterInNames_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "0"
+        ' the import (Button3) adds the fields of each line of a names export, in the columns
+        ' updatemasterlist's import gives the same files
+        For Each col In {"No.", "Name", "Address", "Birthday", "Gender", "Precinct"}
+            table.Columns.Add(col)
+        Next
         selecbrgy()
     End Sub
 

@@ -42,4 +42,12 @@ Module connsel
         Return result
     End Function
 
+    'rights on the master list just opened from selectmasterlist: only the a0 role sees its list,
+    'as LoginForm1.backuperel shows the Dashboard's master list buttons to a0 alone
+    Public Sub privmasterlis()
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is masterlist Or TypeOf f Is masterlist2 Then f.Controls("DataGridView1").Visible = (LoginForm1.Label1.Text = "a0")
+        Next
+    End Sub
+
 End Module

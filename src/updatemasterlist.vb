@@ -30,11 +30,15 @@ Public Class updatemasterlist
     End Sub
     Private Sub updatemasterlist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         connsel.conns()
-        ' importText fills these three string columns in order. A line with fewer fields leaves
-        ' the remaining columns empty; a line with more than three fields makes Rows.Add throw.
+        ' importText fills these six string columns in order, the cells savedata and updateall
+        ' read. A line with fewer fields leaves the remaining columns empty; a line with more than
+        ' six fields makes Rows.Add throw.
         table.Columns.Add("No.", Type.GetType("System.String"))
         table.Columns.Add("Name", Type.GetType("System.String"))
         table.Columns.Add("Address", Type.GetType("System.String"))
+        table.Columns.Add("Birthday", Type.GetType("System.String"))
+        table.Columns.Add("Gender", Type.GetType("System.String"))
+        table.Columns.Add("Precinct", Type.GetType("System.String"))
         DataGridView1.DataSource = table
         Call selectbargy2()
         connsel.conn1.Close()
@@ -45,6 +49,7 @@ Public Class updatemasterlist
 
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        savedata()
     End Sub
 
 
@@ -235,11 +240,10 @@ Public Class updatemasterlist
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' StreamWriter opened with only a path overwrites any existing file.
-        Dim sw As New System.IO.StreamWriter("C:\Users\Administrator\Documents\Data\CARAGA\caraga-list of voters\expo2\BACKUPmasterlist1.txt")
+        System.IO.Directory.CreateDirectory(My.Settings.backupFolder)
+        Dim sw As New System.IO.StreamWriter(System.IO.Path.Combine(My.Settings.backupFolder, "BACKUPmasterlist1.txt"))
 
-        ' Count - 2 stops before the last grid row, which is the blank new-row entry when the grid
-        ' allows adding rows.
-        For row As Integer = 0 To DataGridView1.Rows.Count() - 2
+        For row As Integer = 0 To DataGridView1.Rows.Count() - 1
             For col As Integer = 0 To DataGridView1.Columns.Count() - 1
                 If col = DataGridView1.Columns.Count() - 1 Then
                     ' A cell whose Value is Nothing throws here. A DBNull cell writes an empty
@@ -389,6 +393,7 @@ Public Class updatemasterlist
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        updateall()
     End Sub
     Private Sub loaddataa()
     End Sub
@@ -478,16 +483,7 @@ Public Class updatemasterlist
     End Sub
 
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.DoubleClick
-        OpenFileDialog1.InitialDirectory = "c:\"
-        OpenFileDialog1.Filter = "Document files (*.txt)|*.txt|All files (*.*)|*.*"
-        OpenFileDialog1.FilterIndex = 2
-        OpenFileDialog1.RestoreDirectory = True
-        OpenFileDialog1.Title = "Open a Text File"
-        OpenFileDialog1.ShowDialog()
-        ' Only the file name is stored, not the full path, so a later read of TextBox3 resolves it
-        ' against the current directory. If the dialog is cancelled, FileName keeps its previous
-        ' value.
-        Me.TextBox3.Text = (New System.IO.FileInfo(Me.OpenFileDialog1.FileName).Name)
+        importText()
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
