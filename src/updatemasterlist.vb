@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' Maintenance form for voter and coordinator lists. The grid is bound either to the local
-''' three-column table or to the pco rows loaded by importfromtable, and every save and update
+''' six-column table or to the pco rows loaded by importfromtable, and every save and update
 ''' method reads grid cells by position, so which source is bound decides what each column index
 ''' means.
 ''' </summary>
