@@ -260,6 +260,8 @@ Public Class hhldata
             ' and discards them. The step of 20 in Button5 and Button6 must match this page size.
             pagingAdapter2.Fill(pagingDS3, scrollVal, 20, "lansania_table")
             conn1.Close()
+            ' Under Mono a new DataSource over a filled grid fails unless the old one is dropped first.
+            DataGridView1.DataSource = Nothing
             DataGridView1.DataSource = pagingDS3
             DataGridView1.DataMember = "lansania_table"
 
@@ -371,7 +373,7 @@ Public Class hhldata
                     Dim i As Integer
                     i = .CurrentRow.Index
                     ' These cell positions must follow the lansania column order: 0 id, 1 names, 2
-                    ' purok, 3 barangay, 4 pcc, 6 contact, 7 status, 8 precint. The headers in
+                    ' purok, 3 barangay, 4 pcc, 6 contact, 7 status, 8 precint, 9 cardno. The headers in
                     ' fillist depend on the same order, so reordering the table breaks both.
                     purokid.Text = .Rows(i).Cells(0).Value.ToString
                     names.Text = .Rows(i).Cells(1).Value.ToString
@@ -383,6 +385,7 @@ Public Class hhldata
 
                     precint.Text = .Rows(i).Cells(8).Value.ToString
                     votemj.Text = .Rows(i).Cells(7).Value.ToString
+                    cardno.Text = .Rows(i).Cells(9).Value.ToString
                 End If
             End With
 
