@@ -223,10 +223,12 @@ Public Class pco
             ' from the previous barangay remains.
             If dr.HasRows Then
                 With bcc
+                    ' The style goes first: under Mono, switching it on a bound box keeps a text
+                    ' that stays after Save, Update and Delete unbind the box.
+                    .DropDownStyle = ComboBoxStyle.DropDownList
                     .DataSource = table
                     .DisplayMember = "names"
                     .ValueMember = "names"
-                    .DropDownStyle = ComboBoxStyle.DropDownList
                     .AutoCompleteMode = AutoCompleteMode.SuggestAppend
                     .AutoCompleteSource = AutoCompleteSource.ListItems
                 End With
@@ -285,6 +287,8 @@ Public Class pco
             pagingAdapter.Fill(pagingDS, scrollVal, 10, "pco_table")
             conn1.Close()
 
+            ' Under Mono a new DataSource over a filled grid fails unless the old one is dropped first.
+            Me.DataGridView1.DataSource = Nothing
             Me.DataGridView1.DataSource = pagingDS
             Me.DataGridView1.DataMember = "pco_table"
             With DataGridView1
@@ -328,7 +332,7 @@ Public Class pco
                     ' key, and bccfromtable and the bccofpcc inserts use it as pccidno.
                     purokid.Text = .Rows(id).Cells(0).Value.ToString
                     ' Cells are read by position: 0 id, 1 name, 2 purok, 3 barangay, 4 bcc, 6
-                    ' contact, 7 status, 8 precinct. The header numbering in fillist relies on the
+                    ' contact, 7 status, 8 precinct, 9 cardno. The header numbering in fillist relies on the
                     ' same order.
                     names.Text = .Rows(id).Cells(1).Value.ToString
                     ' Label1 keeps the name as it was loaded from the grid. After names is edited,
@@ -340,6 +344,7 @@ Public Class pco
                     contact.Text = .Rows(id).Cells(6).Value.ToString
                     votemj.Text = .Rows(id).Cells(7).Value.ToString
                     precint.Text = .Rows(id).Cells(8).Value.ToString
+                    cardno.Text = .Rows(id).Cells(9).Value.ToString
                 End If
             End With
         Catch ex As Exception
@@ -367,6 +372,8 @@ Public Class pco
 
             conn1.Close()
 
+            ' Under Mono a new DataSource over a filled grid fails unless the old one is dropped first.
+            Me.DataGridView2.DataSource = Nothing
             Me.DataGridView2.DataSource = pagingDS
             Me.DataGridView2.DataMember = "bccofpcc_table"
             With DataGridView2
