@@ -28,9 +28,8 @@ CREATE TABLE IF NOT EXISTS `purok` (
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- The voters' master list. `address` holds the voter's purok. `purok` and `names` are named only
--- by printNotRecruits.vb (ORDER BY purok) and pco.vb savebcc (WHERE names LIKE); no screen
--- writes them.
+-- The voters' master list. `address` holds the voter's purok. `purok` is named only by
+-- printNotRecruits.vb (ORDER BY purok); no screen writes it.
 CREATE TABLE IF NOT EXISTS `full_data` (
   `id` INT NOT NULL AUTO_INCREMENT,
   `number` INT DEFAULT 0,
@@ -45,7 +44,6 @@ CREATE TABLE IF NOT EXISTS `full_data` (
   `legend` VARCHAR(255) DEFAULT '',
   `d_` VARCHAR(50) DEFAULT '',
   `purok` VARCHAR(255) DEFAULT '',
-  `names` VARCHAR(255) DEFAULT '',
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 

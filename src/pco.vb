@@ -534,7 +534,7 @@ Public Class pco
                 If dr.Read Then
                 Else
                     conns()
-                    cmd = New MySqlCommand("SELECT * FROM full_data where names LIKE  @names", conn1)
+                    cmd = New MySqlCommand("SELECT * FROM full_data where name LIKE  @names", conn1)
                     cmd.Parameters.AddWithValue("@names", "%" + bcc.Text + "%")
                     dr = cmd.ExecuteReader
                     If dr.Read Then
