@@ -36,11 +36,11 @@ Public Class barangaypurok
         conns()
         selectbargy()
         selectpurok()
+        countbrgy()
+        countpurok()
         fillist()
         ComboBox1.Text = ""
         ComboBox2.Text = ""
-        countbrgy()
-        countpurok()
         ' Label3 holds the id of the clicked row for Update and Delete, so it stays hidden.
         Label3.Visible = False
         conn.Close()
@@ -113,7 +113,6 @@ Public Class barangaypurok
         Dim Dt11 As New DataTable
         pagingAdapter.Fill(Dt11)
         Dim uniquepurok As Integer = Dt11.AsEnumerable().Select(Function(row) row.Field(Of String)(1)).Distinct().Count()
-        ' countpurok later overwrites this with the total row count.
         Label5.Text = uniquepurok
 
         With DataGridView1
@@ -255,7 +254,8 @@ Public Class barangaypurok
 
     ''' <summary>
     ''' Wired to CellClick. A header click gives RowIndex -1 and is ignored. Any error is swallowed.
-    ''' Setting each combo text fires TextChanged, which refilters the grid.
+    ''' Setting each combo text fires TextChanged, which refilters the grid, so the barangay is read
+    ''' before the first one is set.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
@@ -263,8 +263,9 @@ Public Class barangaypurok
                 If e.RowIndex >= 0 Then
                     Dim selectedRowIndex As Integer = .CurrentRow.Index
                     Label3.Text = .Rows(selectedRowIndex).Cells("id").Value.ToString
+                    Dim barangay As String = .Rows(selectedRowIndex).Cells("barangay").Value.ToString
                     ComboBox2.Text = .Rows(selectedRowIndex).Cells("purok").Value.ToString
-                    ComboBox1.Text = .Rows(selectedRowIndex).Cells("barangay").Value.ToString
+                    ComboBox1.Text = barangay
                 End If
             End With
         Catch ex As Exception
