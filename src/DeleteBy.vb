@@ -17,7 +17,7 @@ Public Class DeleteBy
     Private sRecord_Count As Integer
 
 
-    Dim conn As MySqlConnection
+    Dim conn As New MySqlConnection
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
 
@@ -349,7 +349,7 @@ Public Class DeleteBy
     Private Sub delhhlmemberbyall()
         Try
             conns()
-            cmd = New MySqlCommand("Delete * from full_data_entry", conn)
+            cmd = New MySqlCommand("Delete from full_data_entry", conn)
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
@@ -506,7 +506,7 @@ Public Class DeleteBy
             End If
             If MsgBox("Are you sure do you want to delete?", vbCritical + vbYesNo + vbQuestion, "Delete") = MsgBoxResult.Yes Then
                 conns()
-                cmd = New MySqlCommand("Delete * from lansania", conn)
+                cmd = New MySqlCommand("Delete from lansania", conn)
                 cmd.ExecuteNonQuery()
                 MsgBox("Successfully Deleted", MsgBoxStyle.Information, "Deleted")
                 delhhlmemberbyall()
@@ -686,6 +686,8 @@ Public Class DeleteBy
             pagingAdapter.Fill(pagingDS, scrollVal, 20, "full_data_entry_table")
             conn.Close()
 
+            ' Under Mono a new DataSource over a filled grid fails unless the old one is dropped first.
+            DataGridView1.DataSource = Nothing
             DataGridView1.DataSource = pagingDS
             DataGridView1.DataMember = "full_data_entry_table"
             With DataGridView1
@@ -777,6 +779,8 @@ Public Class DeleteBy
                 ada.Fill(tbl)
 
             Next
+            ' Under Mono a new DataSource over a filled grid fails unless the old one is dropped first.
+            DataGridView1.DataSource = Nothing
             DataGridView1.DataSource = tbl
 
             With DataGridView1
