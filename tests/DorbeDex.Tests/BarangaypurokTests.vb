@@ -1,6 +1,7 @@
 Imports DorbeDex.My
 
 Public Class BarangaypurokTests
+    Inherits LeaderScreenTests
 
     ''' <summary>Puroks P1, P2 of B1 and Q1 of B2 (ids 1 to 3).</summary>
     Private Shared Function Open() As barangaypurok

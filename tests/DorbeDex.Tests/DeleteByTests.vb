@@ -1,6 +1,7 @@
 Imports DorbeDex.My
 
 Public Class DeleteByTests
+    Inherits LeaderScreenTests
 
     ''' <summary>BCC ZED over PCC CARL over LANSANIA ANA (members M1, M2) and AMY (M3); PCC CORA over ELY (M4).</summary>
     Private Shared Function Open(Optional user As String = "") As DeleteBy
@@ -78,10 +79,8 @@ Public Class DeleteByTests
     Public Sub DeleteBacksUpForTheNamedUsers(user As String, dumps As Integer)
         Run(Sub()
                 Dim f = Open(user)
-                Dim before = Backups()
                 Choose(f, "LANSANIA", "ANA")
-                f.Button1.PerformClick()
-                Assert.Equal(before + dumps, Backups())
+                Assert.Equal(dumps, DumpsWritten(Sub() f.Button1.PerformClick()))
                 Assert.Equal("CARL,CORA AMY,ELY M3,M4", Left())
             End Sub)
     End Sub

@@ -1,36 +1,42 @@
 Imports DorbeDex.My
 
 ''' <summary>Data and steps the leader screens' tests share.</summary>
-Friend Module LeaderScreens
+Public MustInherit Class LeaderScreenTests
 
     ''' <summary>Barangay B1 (puroks P1, P2; voters ANA, BEN, CARL, EVA in P1) and B2 (Q1; DAN).</summary>
-    Sub Seed(user As String)
+    Protected Shared Sub Seed(user As String)
         Sql("INSERT INTO purok (purok, barangay) VALUES ('P1', 'B1'), ('P2', 'B1'), ('Q1', 'B2')")
         Sql("INSERT INTO full_data (name, address, barangay, precinct_number) VALUES ('ANA', 'P1', 'B1', '1A'), ('BEN', 'P1', 'B1', '2A'), ('CARL', 'P1', 'B1', '3A'), ('EVA', 'P1', 'B1', '4A'), ('DAN', 'Q1', 'B2', '5A')")
         MyProject.Forms.Dashboard.Label17.Text = user
     End Sub
 
     ''' <summary>Clicks a cell of the grid's row as the user does.</summary>
-    Sub Click(grid As DataGridView, row As Integer)
+    Protected Shared Sub Click(grid As DataGridView, row As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(1)
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
     End Sub
 
-    Function Items(box As ComboBox) As String
+    Protected Shared Function Items(box As ComboBox) As String
         Return String.Join(",", box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)))
     End Function
 
-    Function Cells(grid As DataGridView, column As String) As String
+    Protected Shared Function Cells(grid As DataGridView, column As String) As String
         Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(column).Value.ToString()))
     End Function
 
-    Function Backups() As Integer
-        Dim folder = DorbeDex.My.MySettings.Default.backupFolder
-        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+    ''' <summary>Runs the action with the backup pointed at a new folder; gives the number of dumps written.</summary>
+    Protected Shared Function DumpsWritten(action As Action) As Integer
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "dorbedex_backup_" & Guid.NewGuid().ToString("N"))
+        DorbeDex.My.MySettings.Default("backupFolder") = folder
+        action()
+        Dim n = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+        If n > 0 Then IO.Directory.Delete(folder, True)
+        Return n
     End Function
-End Module
+End Class
 
 Public Class HhldataTests
+    Inherits LeaderScreenTests
 
     ''' <summary>Seeds the barangays, the master list and the PCC CARL of B1, then opens the screen.</summary>
     Private Shared Function Open(Optional user As String = "") As hhldata
@@ -156,10 +162,8 @@ Public Class HhldataTests
     Public Sub SaveBacksUpForTheNamedUsers(user As String, dumps As Integer)
         Run(Sub()
                 Dim f = Open(user)
-                Dim before = Backups()
                 f.names.Text = "ANA"
-                f.Button1.PerformClick()
-                Assert.Equal(before + dumps, Backups())
+                Assert.Equal(dumps, DumpsWritten(Sub() f.Button1.PerformClick()))
             End Sub)
     End Sub
 End Class

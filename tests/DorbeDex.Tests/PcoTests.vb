@@ -1,6 +1,7 @@
 Imports DorbeDex.My
 
 Public Class PcoTests
+    Inherits LeaderScreenTests
 
     ''' <summary>Seeds the barangays, the master list and the BCC DINA of B1, then opens the screen.</summary>
     Private Shared Function Open(Optional user As String = "") As pco
@@ -152,10 +153,8 @@ Public Class PcoTests
     Public Sub SaveBacksUpForTheNamedUsers(user As String, dumps As Integer)
         Run(Sub()
                 Dim f = Open(user)
-                Dim before = Backups()
                 f.names.Text = "ANA"
-                f.Button1.PerformClick()
-                Assert.Equal(before + dumps, Backups())
+                Assert.Equal(dumps, DumpsWritten(Sub() f.Button1.PerformClick()))
             End Sub)
     End Sub
 End Class
