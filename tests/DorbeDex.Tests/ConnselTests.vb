@@ -19,12 +19,10 @@ Public Class ConnselTests
     Public Sub BackupWritesADumpWithTheRows()
         Run(Sub()
                 Sql("INSERT INTO lansania (names) VALUES ('BACKUP MARKER')")
-                Dim folder = DorbeDex.My.MySettings.Default.backupFolder
-                Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+                Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
+                DorbeDex.My.MySettings.Default("backupFolder") = folder
                 sqlbackuperclik()
-                Dim files = IO.Directory.GetFiles(folder)
-                Assert.Equal(before + 1, files.Length)
-                Assert.Contains("BACKUP MARKER", IO.File.ReadAllText(files.OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()))
+                Assert.Contains("BACKUP MARKER", IO.File.ReadAllText(IO.Directory.GetFiles(folder).Single()))
             End Sub)
     End Sub
 End Class
