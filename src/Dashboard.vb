@@ -34,4 +34,12 @@ Public Class Dashboard
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         barangaypurok.Show()
     End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        databybrgy.Show()
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        databypurok.Show()
+    End Sub
 End Class

@@ -8,7 +8,7 @@ Partial Public Class databybrgy
     ''' </summary>
     Dim pagingDS2 As DataSet
     Dim sRecord_Count As Integer
-    Dim connStrr As String
+    Dim connStrr As String = My.Settings.caragavotersdbConnectionString
 
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label

@@ -324,11 +324,111 @@ Partial Public Class databybrgy
         Label84.Text = Label84.Text + "%"
 
     End Sub
+    ''' <summary>
+    ''' Counts the entered (full_data_entry) and full (full_data) rows of the barangays that have no
+    ''' step of their own, runs the SAN MIGUEL ... STA. FE steps, then each remaining, percentage and
+    ''' the totals. Button1 counts again.
+    ''' </summary>
+    Private Sub databybrgy_Load(sender As Object, e As EventArgs) Handles MyBase.Load, Button1.Click
+        Dim names() As String = {"ALVAR", "CANINGAG", "D.L. BALANTE", "LAMIAWAN", "MANORIGAO", "MERCEDES", "PALMA GIL", "PICHON", "P.M. SOBRECAREY", "POBLACION", "SAN ANTONIO", "SAN JOSE", "SAN LUIS"}
+        Dim labels() As Label = {Label4, Label5, Label9, Label10, Label13, Label14, Label17, Label18, Label21, Label22, Label25, Label26, Label29, Label30, Label33, Label34, Label37, Label38, Label41, Label42, Label45, Label46, Label49, Label50, Label85, Label86}
+        conns()
+        For i = 0 To 25
+            Dim cmd As New MySqlCommand("SELECT COUNT(*) FROM " & {"full_data_entry", "full_data"}(i Mod 2) & " where barangay = @barangay", conn1)
+            cmd.Parameters.AddWithValue("@barangay", names(i \ 2))
+            labels(i).Text = cmd.ExecuteScalar()
+        Next
+        conclos()
+        SANMIGUEL()
+        remainalvar()
+        remainCANINGAG()
+        remainBALANTE()
+        remainLAMIAWAN()
+        remainMANORIGAO()
+        remainMERCEDES()
+        remainPALMAGIL()
+        remainPICHON()
+        remainSOBRECAREY()
+        remainPOBLACION()
+        remainSANANTONIO()
+        remainSANJOSE()
+        remainSANLUIS()
+        remainSANMIGUEL()
+        remainSANPEDRO()
+        remainSANTIAGO()
+        remainSTAFE()
+        totalpercentrec()
+    End Sub
+
+    Private Sub remainalvar()
+        Label6.Text = Label5.Text - Label4.Text
+        Label68.Text = Math.Floor(Val(Label4.Text) / Val(Label5.Text) * 100) & "%"
+    End Sub
+    Private Sub remainCANINGAG()
+        Label11.Text = Label10.Text - Label9.Text
+        Label69.Text = Math.Floor(Val(Label9.Text) / Val(Label10.Text) * 100) & "%"
+    End Sub
+    Private Sub remainBALANTE()
+        Label15.Text = Label14.Text - Label13.Text
+        Label70.Text = Math.Floor(Val(Label13.Text) / Val(Label14.Text) * 100) & "%"
+    End Sub
+    Private Sub remainLAMIAWAN()
+        Label19.Text = Label18.Text - Label17.Text
+        Label71.Text = Math.Floor(Val(Label17.Text) / Val(Label18.Text) * 100) & "%"
+    End Sub
+    Private Sub remainMANORIGAO()
+        Label23.Text = Label22.Text - Label21.Text
+        Label72.Text = Math.Floor(Val(Label21.Text) / Val(Label22.Text) * 100) & "%"
+    End Sub
+    Private Sub remainMERCEDES()
+        Label27.Text = Label26.Text - Label25.Text
+        Label73.Text = Math.Floor(Val(Label25.Text) / Val(Label26.Text) * 100) & "%"
+    End Sub
+    Private Sub remainPALMAGIL()
+        Label31.Text = Label30.Text - Label29.Text
+        Label74.Text = Math.Floor(Val(Label29.Text) / Val(Label30.Text) * 100) & "%"
+    End Sub
+    Private Sub remainPICHON()
+        Label35.Text = Label34.Text - Label33.Text
+        Label75.Text = Math.Floor(Val(Label33.Text) / Val(Label34.Text) * 100) & "%"
+    End Sub
+    Private Sub remainSOBRECAREY()
+        Label39.Text = Label38.Text - Label37.Text
+        Label76.Text = Math.Floor(Val(Label37.Text) / Val(Label38.Text) * 100) & "%"
+    End Sub
+    Private Sub remainPOBLACION()
+        Label43.Text = Label42.Text - Label41.Text
+        Label77.Text = Math.Floor(Val(Label41.Text) / Val(Label42.Text) * 100) & "%"
+    End Sub
+    Private Sub remainSANANTONIO()
+        Label47.Text = Label46.Text - Label45.Text
+        Label78.Text = Math.Floor(Val(Label45.Text) / Val(Label46.Text) * 100) & "%"
+    End Sub
+    Private Sub remainSANJOSE()
+        Label51.Text = Label50.Text - Label49.Text
+        Label79.Text = Math.Floor(Val(Label49.Text) / Val(Label50.Text) * 100) & "%"
+    End Sub
+    Private Sub remainSANLUIS()
+        Label87.Text = Label86.Text - Label85.Text
+        Label80.Text = Math.Floor(Val(Label85.Text) / Val(Label86.Text) * 100) & "%"
+    End Sub
+    ''' <summary>
+    ''' The same rule over all barangays: entered into Label92, full into Label93, remaining into
+    ''' Label94 and percentage into Label95.
+    ''' </summary>
+    Private Sub totalpercentrec()
+        Dim entered() As Label = {Label4, Label9, Label13, Label17, Label21, Label25, Label29, Label33, Label37, Label41, Label45, Label49, Label85, Label53, Label57, Label61, Label65}
+        Dim full() As Label = {Label5, Label10, Label14, Label18, Label22, Label26, Label30, Label34, Label38, Label42, Label46, Label50, Label86, Label54, Label58, Label62, Label66}
+        Label92.Text = entered.Sum(Function(x) Val(x.Text))
+        Label93.Text = full.Sum(Function(x) Val(x.Text))
+        Label94.Text = Label93.Text - Label92.Text
+        Label95.Text = Math.Floor(Val(Label92.Text) / Val(Label93.Text) * 100) & "%"
+    End Sub
     Private Sub Panel1_Paint(sender As Object, e As PaintEventArgs)
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' The buttons and the checkbox are hidden before printing so PrintForm does not capture
         ' them in the form image.
         Button1.Visible = False
@@ -344,11 +444,11 @@ Partial Public Class databybrgy
         PrintForm1.Print()
         Button1.Visible = True
         Button2.Visible = True
-        CheckBox1.Visible = False
+        CheckBox1.Visible = True
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         ' This handler does not call the lansania methods itself. It only shows loadingform labelled
         ' "leaders" and starts that form's timer.
         loadingform.Show()
