@@ -159,4 +159,75 @@ Partial Public Class databypurok
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+    ''' <summary>The barangays of the purok table, each once.</summary>
+    Private Sub databypurok_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Dim table As New DataTable
+        Call New MySqlDataAdapter("SELECT barangay FROM purok ORDER BY barangay ASC", connStrr).Fill(table)
+        barangay.DataSource = (From row In table Select row.Field(Of String)(0)).Distinct.ToList()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the chosen barangay's puroks, one a grid row, and counts each row's voters (tN) and
+    ''' entered members (rN) afresh.
+    ''' </summary>
+    Private Sub barangay_SelectedIndexChanged(sender As Object, e As EventArgs) Handles barangay.SelectedIndexChanged, Button1.Click
+        Dim table As New DataTable
+        Dim adapter As New MySqlDataAdapter("SELECT purok FROM purok where barangay = @barangay ORDER BY purok ASC", connStrr)
+        adapter.SelectCommand.Parameters.AddWithValue("@barangay", barangay.Text)
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
+        For Each l In purokLabels("t").Concat(purokLabels("r")).Concat(purokLabels("rem")).Concat(purokLabels("p"))
+            l.Text = "0"
+        Next
+        fillistT1full()
+        fillistR1full()
+        remm1()
+    End Sub
+
+    Private Function purokLabels(prefix As String) As Label()
+        Return Enumerable.Range(1, 18).Select(Function(i) CType(Panel1.Controls(prefix & i), Label)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Remaining (tN - rN) and percentage of each purok row listed, as databybrgy computes them;
+    ''' the totals: voters Label92, entered Label90, percentage Label91, remaining Label93.
+    ''' </summary>
+    Private Sub remm1()
+        Dim t = purokLabels("t"), r = purokLabels("r"), rm = purokLabels("rem"), p = purokLabels("p")
+        For i = 0 To Math.Min(DataGridView1.RowCount, 18) - 1
+            rm(i).Text = t(i).Text - r(i).Text
+            p(i).Text = Math.Floor(Val(r(i).Text) / Val(t(i).Text) * 100) & "%"
+        Next
+        Label92.Text = t.Sum(Function(x) Val(x.Text))
+        Label90.Text = r.Sum(Function(x) Val(x.Text))
+        Label93.Text = Label92.Text - Label90.Text
+        Label91.Text = Math.Floor(Val(Label90.Text) / Val(Label92.Text) * 100) & "%"
+    End Sub
+
+    ''' <summary>Adds (checked) or takes off (unchecked) the PCC, BCC and LANSANIA leaders of each row.</summary>
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        alvarpco()
+        r1bcc()
+        r1hhl()
+    End Sub
+
+    ''' <summary>The LANSANIA count of rows 1 to 11, which the r12hhl chain leaves out; then r12hhl.</summary>
+    Private Sub r1hhl()
+        Dim r = purokLabels("r")
+        For i = 0 To Math.Min(DataGridView1.RowCount, 11) - 1
+            Using conn As New MySqlConnection(connStrr), comm As New MySqlCommand("SELECT COUNT(*) FROM lansania where purok = @purok AND barangay = @barangay", conn)
+                comm.Parameters.AddWithValue("@purok", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
+                comm.Parameters.AddWithValue("@barangay", barangay.Text)
+                conn.Open()
+                r(i).Text += If(CheckBox1.Checked, 1, -1) * Convert.ToInt16(comm.ExecuteScalar())
+            End Using
+        Next
+        r12hhl()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        PrintForm1.PrintAction = PrintAction.PrintToPreview
+        PrintForm1.Print()
+    End Sub
 End Class
