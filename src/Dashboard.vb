@@ -42,4 +42,12 @@ Public Class Dashboard
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         selectmasterlist.Show()
     End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        databybrgy.Show()
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        databypurok.Show()
+    End Sub
 End Class
