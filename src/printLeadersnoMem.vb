@@ -237,7 +237,7 @@ Public Class printLeadersnoMem
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-
+        ComboBox1_SelectedIndexChanged(sender, e)
     End Sub
 
     ''' <summary>
@@ -257,6 +257,6 @@ Public Class printLeadersnoMem
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-
+        ComboBox2_SelectedIndexChanged(sender, e)
     End Sub
 End Class

@@ -4,7 +4,8 @@
 Public Class printduplicatedmaster
 
     Private Sub printdetails_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-
-
+        Me.caragavotersdbDataSet.EnforceConstraints = False
+        Me.full_dataTableAdapter.FillByDuplicatedMasterlist(Me.caragavotersdbDataSet.full_data)
+        Me.ReportViewer1.RefreshReport()
     End Sub
 End Class

@@ -54,6 +54,7 @@ Public Class printperprecint
         Try
             ' Arguments go precinct first, then barangay. These four tables back the report
             ' sources byrec, LANSANIA, pcc and bcc, so refresh only after all are filled.
+            Me.caragavotersdbDataSet.EnforceConstraints = False
             full_data_entryTableAdapter.FillByprecintBrgy(Me.caragavotersdbDataSet.full_data_entry, ComboBox2.Text, ComboBox1.Text)
             hlldetailsTableAdapter.FillByprecintBrgy(Me.caragavotersdbDataSet.hlldetails, ComboBox2.Text, ComboBox1.Text)
             pccdetailsTableAdapter.FillByprecintBrgy(Me.caragavotersdbDataSet.pccdetails, ComboBox2.Text, ComboBox1.Text)

@@ -136,10 +136,12 @@ Public Class printperpuroksum
         Try
             ' Purok text goes before barangay text, following the parameter order of
             ' FillByPurokSum.
+            Me.caragavotersdbDataSet.EnforceConstraints = False
             Me.full_dataTableAdapter.FillByPurokSum(Me.caragavotersdbDataSet.full_data, ComboBox2.Text, ComboBox1.Text)
             Me.full_data_entryTableAdapter.FillBypurokSum(Me.caragavotersdbDataSet.full_data_entry, ComboBox2.Text, ComboBox1.Text)
             DataGridView1.Refresh()
             DataGridView2.Refresh()
+            Me.ReportViewer1.RefreshReport()
         Catch ex As Exception
 
         End Try
