@@ -67,4 +67,9 @@ Public Class DataEntry
         fillist()
         Dashboard.counters()
     End Sub
+
+    'the report of the members, for the barangay and purok chosen here
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        PrintData.Show()
+    End Sub
 End Class

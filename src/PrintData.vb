@@ -59,9 +59,9 @@ Public Class PrintData
 
 
             With ComboBox1
-                .DataSource = dbDataSet
                 .DisplayMember = "names"
                 .ValueMember = "names"
+                .DataSource = dbDataSet
                 .DropDownStyle = ComboBoxStyle.DropDown
                 .AutoCompleteMode = AutoCompleteMode.SuggestAppend
                 .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -88,9 +88,9 @@ Public Class PrintData
 
 
             With ComboBox1
-                .DataSource = dbDataSet
                 .DisplayMember = "name"
                 .ValueMember = "name"
+                .DataSource = dbDataSet
                 .DropDownStyle = ComboBoxStyle.DropDown
                 .AutoCompleteMode = AutoCompleteMode.SuggestAppend
                 .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -114,9 +114,9 @@ Public Class PrintData
 
 
             With ComboBox1
-                .DataSource = dbDataSet
                 .DisplayMember = "names"
                 .ValueMember = "names"
+                .DataSource = dbDataSet
                 .DropDownStyle = ComboBoxStyle.DropDown
                 .AutoCompleteMode = AutoCompleteMode.SuggestAppend
                 .AutoCompleteSource = AutoCompleteSource.ListItems
@@ -142,9 +142,9 @@ Public Class PrintData
 
 
             With ComboBox1
-                .DataSource = dbDataSet
                 .DisplayMember = "names"
                 .ValueMember = "names"
+                .DataSource = dbDataSet
                 .DropDownStyle = ComboBoxStyle.DropDown
                 .AutoCompleteMode = AutoCompleteMode.SuggestAppend
                 .AutoCompleteSource = AutoCompleteSource.ListItems
