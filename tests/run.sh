@@ -6,6 +6,7 @@ cd "$(dirname "$0")/.."
 bash db/setup.sh caragavotersdb_test || exit 1
 mariadb -e "DROP DATABASE caragavotersdb_test" && bash db/setup.sh caragavotersdb_test || exit 1
 dotnet build tests/DorbeDex.Tests/DorbeDex.Tests.vbproj -nologo -v q || exit 1
+rm -f /tmp/dorbedex-tests.xml
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 MONO_IOMAP=all xvfb-run -a mono "$runner" tests/DorbeDex.Tests/bin/Debug/net48/DorbeDex.Tests.dll -xml /tmp/dorbedex-tests.xml "$@"
 rc=$?

@@ -54,20 +54,35 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Deletes every row of every table of the test database.</summary>
+    ''' <summary>
+    ''' Deletes every row of every table of the test database, and ends the connections that the
+    ''' screens of earlier tests left open (as the program does over a session), so that they do not
+    ''' add up to the server's limit.
+    ''' </summary>
     Public Sub Reset()
+        MySqlConnection.ClearAllPools()
         Using c = Open()
-            Dim tables As New List(Of String)
-            Using r = New MySqlCommand("SELECT table_name FROM information_schema.tables WHERE table_schema = DATABASE()", c).ExecuteReader()
-                While r.Read()
-                    tables.Add(r.GetString(0))
-                End While
-            End Using
-            For Each t In tables
+            For Each id In Column(c, "SELECT id FROM information_schema.processlist WHERE user = SUBSTRING_INDEX(USER(), '@', 1) AND id <> CONNECTION_ID()")
+                Try
+                    Call New MySqlCommand("KILL " & id, c).ExecuteNonQuery()
+                Catch ex As MySqlException 'it ended by itself meanwhile
+                End Try
+            Next
+            For Each t In Column(c, "SELECT table_name FROM information_schema.tables WHERE table_schema = DATABASE()")
                 Call New MySqlCommand("TRUNCATE TABLE `" & t & "`", c).ExecuteNonQuery()
             Next
         End Using
     End Sub
+
+    Private Function Column(c As MySqlConnection, query As String) As List(Of String)
+        Dim values As New List(Of String)
+        Using r = New MySqlCommand(query, c).ExecuteReader()
+            While r.Read()
+                values.Add(r(0).ToString())
+            End While
+        End Using
+        Return values
+    End Function
 
     ''' <summary>Runs sql on the test database, its values given as @p0, @p1, ...</summary>
     Public Function Sql(text As String, ParamArray values() As Object) As Object
