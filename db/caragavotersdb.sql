@@ -28,8 +28,7 @@ CREATE TABLE IF NOT EXISTS `purok` (
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
--- The voters' master list. `address` holds the voter's purok. `purok` is named only by
--- printNotRecruits.vb (ORDER BY purok); no screen writes it.
+-- The voters' master list. `address` holds the voter's purok.
 CREATE TABLE IF NOT EXISTS `full_data` (
   `id` INT NOT NULL AUTO_INCREMENT,
   `number` INT DEFAULT 0,
@@ -43,7 +42,6 @@ CREATE TABLE IF NOT EXISTS `full_data` (
   `province` VARCHAR(255) DEFAULT '',
   `legend` VARCHAR(255) DEFAULT '',
   `d_` VARCHAR(50) DEFAULT '',
-  `purok` VARCHAR(255) DEFAULT '',
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
@@ -176,13 +174,5 @@ CREATE TABLE IF NOT EXISTS `masterlist2_test1` (
   `Gender` VARCHAR(255) DEFAULT '',
   `precinct_number` VARCHAR(255) DEFAULT '',
   `barangay` VARCHAR(255) DEFAULT '',
-  PRIMARY KEY (`id`)
-) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
-
--- Named only by updatemasterlist.vb update2 (UPDATE emplist SET empphoto = ...), which no
--- screen calls.
-CREATE TABLE IF NOT EXISTS `emplist` (
-  `id` INT NOT NULL AUTO_INCREMENT,
-  `empphoto` VARCHAR(255) DEFAULT '',
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Module connsel
 
     Public conn1 As MySqlConnection

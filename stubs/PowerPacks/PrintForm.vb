@@ -1,10 +1,6 @@
 ' Stand-in for the VB PowerPacks PrintForm component, which no package registry serves: only the
 ' members the program uses. Print draws the form as shown (DrawToBitmap) and previews, saves or
 ' prints that image as PrintAction says.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks.Printing
 

@@ -2,9 +2,6 @@
 ' serves. It has only the members the program calls. RefreshReport renders nothing of its own: for
 ' each DataSet the .rdlc declares, it shows the rows of the data source of that name in a read-only
 ' grid, with the report's parameter values above them.
-Imports System.Collections.ObjectModel
-Imports System.Windows.Forms
-Imports System.Xml
 
 Public Enum PageCountMode
     Estimate

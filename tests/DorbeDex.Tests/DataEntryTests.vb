@@ -1,5 +1,3 @@
-Imports DorbeDex.My
-
 Public Class DataEntryTests
 
     'a barangay B1 with purok P1, its voter JUAN, its LANSANIA LEO and an entered member MARIA

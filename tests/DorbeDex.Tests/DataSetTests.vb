@@ -1,6 +1,3 @@
-Imports DorbeDex
-Imports DorbeDex.caragavotersdbDataSetTableAdapters
-
 Public Class DataSetTests
 
     <Fact>

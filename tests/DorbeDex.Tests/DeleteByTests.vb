@@ -1,5 +1,3 @@
-Imports DorbeDex.My
-
 Public Class DeleteByTests
     Inherits LeaderScreenTests
 

@@ -1,5 +1,3 @@
-Imports DorbeDex.My
-
 ''' <summary>Data and steps the leader screens' tests share.</summary>
 Public MustInherit Class LeaderScreenTests
 

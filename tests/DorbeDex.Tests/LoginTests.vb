@@ -1,5 +1,3 @@
-Imports DorbeDex.My
-
 Public Class LoginTests
 
     Private Shared Sub AddUser(name As String, password As String, role As String)
@@ -41,7 +39,7 @@ Public Class LoginTests
                 AddUser("clerk", "secret", "a0")
                 Login("clerk", "wrong")
                 Assert.Contains("Wrong Username or Password", Messages)
-                Assert.False(MyProject.Forms.LoginForm1.Label1.Text = "a0")
+                Assert.False(MyProject.Forms.Dashboard.Visible)
             End Sub)
     End Sub
 
@@ -52,7 +50,7 @@ Public Class LoginTests
                 Sql("INSERT INTO full_data_entry (name) VALUES ('A'), ('B')")
                 Sql("INSERT INTO lansania (names) VALUES ('C')")
                 Dim d = MyProject.Forms.Dashboard
-                d.counters()
+                d.Show()
                 Assert.Equal({"3", "2", "1", "0", "0"}, {d.Label1.Text, d.Label2.Text, d.Label3.Text, d.Label4.Text, d.Label5.Text})
             End Sub)
     End Sub

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports DorbeDex.My
-
 Public Class MasterListTests
 
     'raises a control's protected On<Event>, as the user's click or double click would

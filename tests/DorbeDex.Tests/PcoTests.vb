@@ -1,5 +1,3 @@
-Imports DorbeDex.My
-
 Public Class PcoTests
     Inherits LeaderScreenTests
 

@@ -1,6 +1,3 @@
-Imports DorbeDex.My
-Imports Microsoft.Reporting.WinForms
-
 ''' <summary>Each report screen as the Dashboard opens it, on one recruit (ANA) under the chain LEO (LANSANIA), PAT (PCC), BOB (BCC).</summary>
 Public Class ReportTests
 

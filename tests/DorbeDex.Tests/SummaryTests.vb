@@ -1,5 +1,3 @@
-Imports DorbeDex.My
-
 Public Class SummaryTests
 
     Private Shared Sub Voters(table As String, barangay As String, purok As String, n As Integer)

@@ -1,5 +1,3 @@
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -21,7 +19,7 @@ Public Module Ui
         Messages.Clear()
         Answer = DialogResult.Yes
         Dim err As Exception = Nothing
-        Dim t As New Thread(
+        Dim t As New Threading.Thread(
             Sub()
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler timer.Tick, AddressOf CloseMessageBoxes
@@ -36,7 +34,7 @@ Public Module Ui
                     f.Dispose()
                 Next
             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
+        t.SetApartmentState(Threading.ApartmentState.STA)
         t.Start()
         If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the test's screen did not return")
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
@@ -62,7 +60,7 @@ Public Module Ui
     Public Sub Reset()
         MySqlConnection.ClearAllPools()
         Using c = Open()
-            For Each id In Column(c, "SELECT id FROM information_schema.processlist WHERE user = SUBSTRING_INDEX(USER(), '@', 1) AND id <> CONNECTION_ID()")
+            For Each id In Column(c, "SELECT id FROM information_schema.processlist WHERE user = SUBSTRING_INDEX(USER(), '@', 1) AND db = DATABASE() AND id <> CONNECTION_ID()")
                 Try
                     Call New MySqlCommand("KILL " & id, c).ExecuteNonQuery()
                 Catch ex As MySqlException 'it ended by itself meanwhile
