@@ -349,7 +349,7 @@ Public Class DeleteBy
     Private Sub delhhlmemberbyall()
         Try
             conns()
-            cmd = New MySqlCommand("Delete from full_data_entry", conn)
+            cmd = New MySqlCommand("Delete * from full_data_entry", conn)
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
@@ -506,7 +506,7 @@ Public Class DeleteBy
             End If
             If MsgBox("Are you sure do you want to delete?", vbCritical + vbYesNo + vbQuestion, "Delete") = MsgBoxResult.Yes Then
                 conns()
-                cmd = New MySqlCommand("Delete from lansania", conn)
+                cmd = New MySqlCommand("Delete * from lansania", conn)
                 cmd.ExecuteNonQuery()
                 MsgBox("Successfully Deleted", MsgBoxStyle.Information, "Deleted")
                 delhhlmemberbyall()

@@ -327,7 +327,7 @@ Partial Public Class databybrgy
     ''' <summary>
     ''' Counts the entered (full_data_entry) and full (full_data) rows of the barangays that have no
     ''' step of their own, runs the SAN MIGUEL ... STA. FE steps, then each remaining, percentage and
-    ''' the totals. Button1 counts again.
+    ''' the totals, with the leaders while CheckBox1 is checked. Button1 counts again.
     ''' </summary>
     Private Sub databybrgy_Load(sender As Object, e As EventArgs) Handles MyBase.Load, Button1.Click
         Dim names() As String = {"ALVAR", "CANINGAG", "D.L. BALANTE", "LAMIAWAN", "MANORIGAO", "MERCEDES", "PALMA GIL", "PICHON", "P.M. SOBRECAREY", "POBLACION", "SAN ANTONIO", "SAN JOSE", "SAN LUIS"}
@@ -358,6 +358,7 @@ Partial Public Class databybrgy
         remainSANTIAGO()
         remainSTAFE()
         totalpercentrec()
+        If CheckBox1.Checked Then alvarpco()
     End Sub
 
     Private Sub remainalvar()

@@ -169,7 +169,7 @@ Partial Public Class databypurok
 
     ''' <summary>
     ''' Lists the chosen barangay's puroks, one a grid row, and counts each row's voters (tN) and
-    ''' entered members (rN) afresh.
+    ''' entered members (rN) afresh, with the leaders while CheckBox1 is checked.
     ''' </summary>
     Private Sub barangay_SelectedIndexChanged(sender As Object, e As EventArgs) Handles barangay.SelectedIndexChanged, Button1.Click
         Dim table As New DataTable
@@ -182,7 +182,8 @@ Partial Public Class databypurok
         Next
         fillistT1full()
         fillistR1full()
-        remm1()
+        'the leaders chain ends with remm1
+        If CheckBox1.Checked Then CheckBox1_CheckedChanged(sender, e) Else remm1()
     End Sub
 
     Private Function purokLabels(prefix As String) As Label()

@@ -12,7 +12,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;user id=dorbedex;password=dorbedex;database=caragavotersdb;port=3306")>
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;user id=dorbedex;password=dorbedex;database=caragavotersdb;port=3306;pooling=false")>
         Public ReadOnly Property caragavotersdbConnectionString() As String
             Get
                 Return CType(Me("caragavotersdbConnectionString"), String)

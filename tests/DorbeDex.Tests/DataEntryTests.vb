@@ -6,8 +6,9 @@ Public Class DataEntryTests
         Sql("INSERT INTO full_data (number, name, address, birthday, Gender, precinct_number, barangay, municipality, province) VALUES (7, 'JUAN', 'P1', '1990-01-02', 'M', '0001A', 'B1', 'TOWN', 'PROV')")
         Sql("INSERT INTO lansania (names, barangay) VALUES ('LEO', 'B1')")
         Sql("INSERT INTO full_data_entry (name, barangay, address) VALUES ('MARIA', 'B1', 'P1')")
+        MyProject.Forms.Dashboard.Show()
+        MyProject.Forms.Dashboard.Button1.PerformClick()
         Dim f = MyProject.Forms.DataEntry
-        f.Show()
         Return f
     End Function
 

@@ -8,8 +8,9 @@ Public Class DeleteByTests
         Sql("INSERT INTO lansania (names, pcc) VALUES ('ANA', 'CARL'), ('AMY', 'CARL'), ('ELY', 'CORA')")
         Sql("INSERT INTO full_data_entry (name, pco) VALUES ('M1', 'ANA'), ('M2', 'ANA'), ('M3', 'AMY'), ('M4', 'ELY')")
         MyProject.Forms.Dashboard.Label17.Text = user
+        MyProject.Forms.Dashboard.Show()
+        MyProject.Forms.Dashboard.Button7.PerformClick()
         Dim f = MyProject.Forms.DeleteBy
-        f.Show()
         Return f
     End Function
 

@@ -40,8 +40,9 @@ Public Class HhldataTests
     Private Shared Function Open(Optional user As String = "") As hhldata
         Seed(user)
         Sql("INSERT INTO pco (names, purok, barangay) VALUES ('CARL', 'P1', 'B1')")
+        MyProject.Forms.Dashboard.Show()
+        MyProject.Forms.Dashboard.Button2.PerformClick()
         Dim f = MyProject.Forms.hhldata
-        f.Show()
         Return f
     End Function
 

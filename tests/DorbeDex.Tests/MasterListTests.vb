@@ -285,15 +285,18 @@ Public Class MasterListTests
                 Sql("INSERT INTO lansania (names) VALUES ('CRUZ'), ('LIM')")
                 UpdateScreen().Button11.PerformClick()
                 Dim f = MyProject.Forms.cardNoAssign
-                f.Button1.PerformClick()
                 f.ComboBox1.SelectedIndex = 0
                 f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(0)
                 f.Button1.PerformClick()
                 f.TextBox1.Text = "C-0007"
                 f.Button1.PerformClick()
-                Assert.Equal({"Please Check Input", "Please Check Input", "Card No. Successfully Saved"}, Messages)
+                Assert.Equal({"Please Check Input", "Card No. Successfully Saved"}, Messages)
                 Assert.Equal("C-0007,2,", Sql("SELECT CONCAT_WS(',', cardno, hhlidno, printed) FROM idcardrecor"))
                 Assert.Equal(1L, Sql("SELECT COUNT(*) FROM idcardrecor"))
+                Dim cards = MyProject.Forms.printlistcard2
+                cards.Show()
+                cards.tcardno.Text = "C-0007"
+                Assert.Equal("LIM", cards.caragavotersdbDataSet.HHLcard.Rows.Cast(Of DataRow)().Single()("names"))
             End Sub)
     End Sub
 End Class

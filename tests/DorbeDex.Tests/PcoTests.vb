@@ -5,8 +5,9 @@ Public Class PcoTests
     Private Shared Function Open(Optional user As String = "") As pco
         Seed(user)
         Sql("INSERT INTO bcc (names, purok, barangay) VALUES ('DINA', 'P1', 'B1')")
+        MyProject.Forms.Dashboard.Show()
+        MyProject.Forms.Dashboard.Button3.PerformClick()
         Dim f = MyProject.Forms.pco
-        f.Show()
         Return f
     End Function
 

@@ -48,8 +48,10 @@ Public Class SummaryTests
                     Do
                         Application.DoEvents()
                     Loop While Application.OpenForms.OfType(Of loadingform)().Any() AndAlso Now < until
-                    Assert.Equal(If(check, "4 4 0 100% 1 5 6 1 83%", "1 4 3 25% 0 1 6 5 16%"),
-                                 Texts(f.Label4, f.Label5, f.Label6, f.Label68, f.Label65, f.Label92, f.Label93, f.Label94, f.Label95))
+                    Dim expected = If(check, "4 4 0 100% 1 5 6 1 83%", "1 4 3 25% 0 1 6 5 16%")
+                    Assert.Equal(expected, Texts(f.Label4, f.Label5, f.Label6, f.Label68, f.Label65, f.Label92, f.Label93, f.Label94, f.Label95))
+                    f.Button1.PerformClick()
+                    Assert.Equal(expected, Texts(f.Label4, f.Label5, f.Label6, f.Label68, f.Label65, f.Label92, f.Label93, f.Label94, f.Label95))
                 Next
                 Assert.Empty(Messages)
             End Sub)
@@ -87,9 +89,25 @@ Public Class SummaryTests
                 Dim f = MyProject.Forms.databypurok
                 f.CheckBox1.Checked = True
                 Assert.Equal("3 1 75% 1 1 50% 4 66%", Texts(f.r1, f.rem1, f.p1, f.r2, f.rem2, f.p2, f.Label90, f.Label91))
+                f.Button1.PerformClick()
+                Assert.Equal("3 1 75% 1 1 50% 4 66%", Texts(f.r1, f.rem1, f.p1, f.r2, f.rem2, f.p2, f.Label90, f.Label91))
                 f.CheckBox1.Checked = False
                 Assert.Equal("0 4 0% 0 2 0% 0 0%", Texts(f.r1, f.rem1, f.p1, f.r2, f.rem2, f.p2, f.Label90, f.Label91))
                 Assert.Empty(Messages)
+            End Sub)
+    End Sub
+    ''' <summary>The chains leave a connection open at each step past the last purok: the screen must go on counting.</summary>
+    <Fact>
+    Public Sub ByPurokKeepsCountingAfterManyChoices()
+        Run(Sub()
+                Sql("INSERT INTO purok (purok, barangay) VALUES ('P1', 'ALVAR'), ('Q1', 'CANINGAG')")
+                Voters("full_data", "ALVAR", "P1", 2)
+                Open(MyProject.Forms.Dashboard.Button12)
+                Dim f = MyProject.Forms.databypurok
+                For i = 1 To 8
+                    f.barangay.SelectedIndex = i Mod 2
+                Next
+                Assert.Equal("2", f.t1.Text)
             End Sub)
     End Sub
 End Class

@@ -54,11 +54,10 @@ Public Module Ui
 
     ''' <summary>
     ''' Deletes every row of every table of the test database, and ends the connections that the
-    ''' screens of earlier tests left open (as the program does over a session), so that they do not
+    ''' screens of earlier tests left open and the collector has not closed yet, so that they do not
     ''' add up to the server's limit.
     ''' </summary>
     Public Sub Reset()
-        MySqlConnection.ClearAllPools()
         Using c = Open()
             For Each id In Column(c, "SELECT id FROM information_schema.processlist WHERE user = SUBSTRING_INDEX(USER(), '@', 1) AND db = DATABASE() AND id <> CONNECTION_ID()")
                 Try
