@@ -24,16 +24,6 @@ Public Class DataEntry
         DataGridView1.DataSource = rows("SELECT * FROM full_data_entry where barangay LIKE @p0 AND address LIKE @p1 ORDER BY id DESC", "%" & barangay.Text & "%", "%" & purok.Text & "%")
     End Sub
 
-    'runs a SELECT whose values are @p0, @p1, ... and returns its rows
-    Private Function rows(sql As String, ParamArray values() As Object) As DataTable
-        Dim adapter As New MySqlDataAdapter(sql, My.Settings.caragavotersdbConnectionString)
-        For i = 0 To values.Length - 1
-            adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-        Next
-        rows = New DataTable()
-        adapter.Fill(rows)
-    End Function
-
     ''' <summary>
     ''' Refused, as in hhldata, when the name is empty, is contained in a name of lansania, pco,
     ''' full_data_entry or bcc, or is not in the master list; otherwise the master-list row is copied

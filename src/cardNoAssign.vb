@@ -8,12 +8,7 @@ Public Class cardNoAssign
     Dim idcols() As String = {"hhlidno", "pccidno", "bccidno", "memidno"}
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim table As New DataTable
-        conns()
-        Dim adapter As New MySqlDataAdapter("SELECT * FROM " & tables(ComboBox1.SelectedIndex), conn1)
-        adapter.Fill(table)
-        conclos()
-        DataGridView1.DataSource = table
+        DataGridView1.DataSource = rows("SELECT * FROM " & tables(ComboBox1.SelectedIndex))
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -20,6 +20,16 @@ Module connsel
         End Try
     End Sub
 
+    'runs a SELECT whose values are @p0, @p1, ... and returns its rows
+    Public Function rows(sql As String, ParamArray values() As Object) As DataTable
+        Dim adapter As New MySqlDataAdapter(sql, My.Settings.caragavotersdbConnectionString)
+        For i = 0 To values.Length - 1
+            adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        rows = New DataTable()
+        adapter.Fill(rows)
+    End Function
+
     'writes a full SQL dump of the database, one file a run, into the backup folder setting
     Public Sub sqlbackuperclik()
         Dim csb As New MySqlConnectionStringBuilder(My.Settings.caragavotersdbConnectionString)

@@ -4,12 +4,7 @@
 Public Class masterlist
 
     Private Sub masterlist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim table As New DataTable
-        conns()
-        Dim adapter As New MySqlDataAdapter("SELECT number,name,address,birthday,Gender,precinct_number,barangay,legend FROM full_data ORDER BY barangay ASC, name ASC", conn1)
-        adapter.Fill(table)
-        conclos()
-        DataGridView1.DataSource = table
+        DataGridView1.DataSource = rows("SELECT number,name,address,birthday,Gender,precinct_number,barangay,legend FROM full_data ORDER BY barangay ASC, name ASC")
         DataGridView1.DefaultCellStyle.Font = New Font("arial", 12)
     End Sub
 End Class

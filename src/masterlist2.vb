@@ -4,12 +4,7 @@
 Public Class masterlist2
 
     Private Sub masterlist2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim table As New DataTable
-        conns()
-        Dim adapter As New MySqlDataAdapter("SELECT vno,vlegend,vname,vaddress,vbarangay,vprecintno FROM masterlist2 ORDER BY vbarangay ASC, vname ASC", conn1)
-        adapter.Fill(table)
-        conclos()
-        DataGridView1.DataSource = table
+        DataGridView1.DataSource = rows("SELECT vno,vlegend,vname,vaddress,vbarangay,vprecintno FROM masterlist2 ORDER BY vbarangay ASC, vname ASC")
         DataGridView1.DefaultCellStyle.Font = New Font("arial", 12)
     End Sub
 End Class
