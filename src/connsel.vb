@@ -4,6 +4,8 @@ Module connsel
 
     Public Sub conns()
         Try
+            'the connection before is closed first, so steps that leave it open do not add up to the server's limit
+            conclos()
             conn1 = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
             conn1.Open()
         Catch ex As Exception

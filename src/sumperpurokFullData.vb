@@ -18,11 +18,12 @@ Public Module sumperpurokFullData
     Private cmd As New MySqlCommand
     Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
-    ''' Builds and opens a new connection on every call, replacing whatever conn held. Each step
-    ''' must close and dispose it before the next step calls this again. Open throws when the
-    ''' server cannot be reached, and the calling step's Catch then leaves its field unchanged.
+    ''' Closes whatever conn held, also when a step threw before closing it, then builds and opens
+    ''' a new connection. Open throws when the server cannot be reached, and the calling step's
+    ''' Catch then leaves its field unchanged.
     ''' </summary>
     Private Sub conns()
+        conn.Close()
         conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub

@@ -20,10 +20,11 @@ Module sumperpurokFullDataEntry
     Private dr As MySqlDataReader
     Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
-    ''' Opens a new connection and stores it in the shared conn field. Each fill method opens its
-    ''' own connection here and closes it before the chained call opens the next one.
+    ''' Closes the connection before, also when a fill method threw before closing it, then opens a
+    ''' new connection and stores it in the shared conn field.
     ''' </summary>
     Private Sub conns()
+        conn.Close()
         conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub
