@@ -63,7 +63,7 @@ Public Class DeleteBy
             For i As Integer = 0 To DataGridView3.Rows.Count - 1
                 conns()
                 cmd = New MySqlCommand("Delete from lansania where pcc = @pcc", conn)
-                cmd.Parameters.AddWithValue("@pcc", "%" & DataGridView3.Rows.Item(i).Cells(0).Value & "%")
+                cmd.Parameters.AddWithValue("@pcc", DataGridView3.Rows.Item(i).Cells(0).Value)
                 cmd.ExecuteNonQuery()
                 MsgBox("LANSANIA List under PCC List of BCC:'" & ComboBox3.Text & "' Successfully Deleted", MsgBoxStyle.Information, "Deleted")
             Next
@@ -575,7 +575,7 @@ Public Class DeleteBy
                 connsel.sqlbackuperclik()
             End If
 
-            delPCCbyname()
+            delHhlbyPCCofBCCname()
         End If
 
     End Sub

@@ -329,7 +329,7 @@ Public Class pco
                     Dim id As Integer
                     id = .CurrentRow.Index
                     ' purokid holds the pco id of the clicked row. Update and Delete use it as the
-                    ' key, and bccfromtable and the bccofpcc inserts use it as pccidno.
+                    ' key, and bccfromtable and Update BCC's bccofpcc insert use it as pccidno.
                     purokid.Text = .Rows(id).Cells(0).Value.ToString
                     ' Cells are read by position: 0 id, 1 name, 2 purok, 3 barangay, 4 bcc, 6
                     ' contact, 7 status, 8 precinct, 9 cardno. The header numbering in fillist relies on the
@@ -401,9 +401,6 @@ Public Class pco
     ' insert in database
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            bcc.DataSource = Nothing
-            bcc.Refresh()
-            bcc.Text = ""
             bccid.Text = ""
             ' Only name, purok and barangay are required. Contact, precinct, card number and
             ' status may be saved blank.
@@ -459,6 +456,10 @@ Public Class pco
 
 
             End If
+            ' The BCC box is emptied only after savepcc has read it.
+            bcc.DataSource = Nothing
+            bcc.Refresh()
+            bcc.Text = ""
             ' Runs whatever the outcome, so the entered values are wiped even after a rejection
             ' message.
             clear()
@@ -497,9 +498,10 @@ Public Class pco
                 cmd.Parameters.AddWithValue("@cardno", cardno.Text)
                 cmd.ExecuteNonQuery()
                 conn1.Close()
+                Dim pccid = cmd.LastInsertedId
                 conns()
                 cmd = New MySqlCommand("Insert into bccofpcc (pccidno,bccname) Values (@pccidno, @bccname)", conn1)
-                cmd.Parameters.AddWithValue("@pccidno", purokid.Text)
+                cmd.Parameters.AddWithValue("@pccidno", pccid)
                 cmd.Parameters.AddWithValue("@bccname", bcc.Text)
                 cmd.ExecuteNonQuery()
                 conn1.Close()
@@ -567,9 +569,6 @@ Public Class pco
     ' update data
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            bcc.DataSource = Nothing
-            bcc.Refresh()
-            bcc.Text = ""
             ' A blank purokid means no grid row was picked, and there would be no record to
             ' update.
             If names.Text = "" Or purok.Text = "" Or barangay.Text = "" Or purokid.Text = "" Then
@@ -629,6 +628,10 @@ Public Class pco
                 End If
 
             End If
+            ' The BCC box is emptied only after the update has read it.
+            bcc.DataSource = Nothing
+            bcc.Refresh()
+            bcc.Text = ""
 
         Catch ex As Exception
             MsgBox(ex.Message())

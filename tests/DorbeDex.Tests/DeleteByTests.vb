@@ -61,6 +61,17 @@ Public Class DeleteByTests
     End Sub
 
     <Fact>
+    Public Sub BccNameDeletesTheLansaniaUnderItsPccs()
+        Run(Sub()
+                Dim f = Open()
+                Choose(f, "BCC", "ZED")
+                f.Button1.PerformClick()
+                Assert.Equal({"LANSANIA List under PCC List of BCC:'ZED' Successfully Deleted"}, Messages)
+                Assert.Equal("CARL,CORA ELY M1,M2,M3,M4", Left())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeleteWithoutANameIsRefused()
         Run(Sub()
                 Dim f = Open()

@@ -13,7 +13,7 @@ Public Class PcoTests
 
     ''' <summary>The PCC ANA of B1 (id 1, card C-9) with its BCC DINA and its LANSANIA BEN.</summary>
     Private Shared Function OpenWithAna() As pco
-        Sql("INSERT INTO pco (names, purok, barangay, precint, cardno) VALUES ('ANA', 'P1', 'B1', '1A', 'C-9')")
+        Sql("INSERT INTO pco (names, purok, barangay, bcc, precint, cardno) VALUES ('ANA', 'P1', 'B1', 'DINA', '1A', 'C-9')")
         Sql("INSERT INTO bccofpcc (pccidno, bccname, bccbrgy, bccpurok) VALUES ('1', 'DINA', 'B1', 'P1')")
         Sql("INSERT INTO lansania (names, barangay, pcc) VALUES ('BEN', 'B1', 'ANA')")
         Dim f = Open()
@@ -46,15 +46,18 @@ Public Class PcoTests
     End Sub
 
     <Fact>
-    Public Sub SaveAddsThePcc()
+    Public Sub SaveAddsThePccWithTheTypedBccLinkedToItsId()
         Run(Sub()
                 Dim f = Open()
                 f.names.Text = "ANA"
+                f.bcc.Text = "DINA"
                 f.cardno.Text = "C-1"
                 f.Button1.PerformClick()
                 Assert.Equal({"Successfully Saved"}, Messages)
-                Assert.Equal("ANA/P1/B1//1A/C-1", Pccs())
+                Assert.Equal("ANA/P1/B1/DINA/1A/C-1", Pccs())
                 Assert.Equal({"ANA", "1"}, {Cells(f.DataGridView1, "names"), f.Label5.Text})
+                Click(f.DataGridView1, 0)
+                Assert.Equal({"DINA", "1"}, {Cells(f.DataGridView2, "bccname"), Cells(f.DataGridView2, "pccidno")})
             End Sub)
     End Sub
 
@@ -87,7 +90,7 @@ Public Class PcoTests
                 f.names.Text = "EVA"
                 f.Button2.PerformClick()
                 Assert.Contains("Successfully Updated", Messages)
-                Assert.Equal("EVA/P1/B1//4A/C-9", Pccs())
+                Assert.Equal("EVA/P1/B1/DINA/4A/C-9", Pccs())
                 Assert.Equal("EVA", Sql("SELECT pcc FROM lansania"))
                 Assert.Equal("EVA", Cells(f.DataGridView1, "names"))
             End Sub)
