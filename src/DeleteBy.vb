@@ -60,8 +60,8 @@ Public Class DeleteBy
             End If
 
 
+            conns()
             For i As Integer = 0 To DataGridView3.Rows.Count - 1
-                conns()
                 cmd = New MySqlCommand("Delete from lansania where pcc = @pcc", conn)
                 cmd.Parameters.AddWithValue("@pcc", DataGridView3.Rows.Item(i).Cells(0).Value)
                 cmd.ExecuteNonQuery()
@@ -81,8 +81,8 @@ Public Class DeleteBy
     End Sub
 
     ''' <summary>
-    ''' Deletes the full_data_entry rows whose pco equals each LANSANIA name in DataGridView2, opening a
-    ''' connection for every row.
+    ''' Deletes the full_data_entry rows whose pco equals each LANSANIA name in DataGridView2, on one
+    ''' connection.
     ''' </summary>
     Private Sub delMemberOfHhlbyPCCname()
         Try
@@ -95,8 +95,8 @@ Public Class DeleteBy
             ' The names come from the first column of DataGridView2 as last loaded, not from the
             ' database. So this still finds the LANSANIA names after delhhlbyPCCname has removed their
             ' lansania rows. If the grid is empty the loop runs zero times and no message appears.
+            conns()
             For i As Integer = 0 To DataGridView2.Rows.Count - 1
-                conns()
                 cmd = New MySqlCommand("Delete from full_data_entry where pco = @pco", conn)
                 cmd.Parameters.AddWithValue("@pco", DataGridView2.Rows.Item(i).Cells(0).Value)
                 cmd.ExecuteNonQuery()
@@ -131,6 +131,7 @@ Public Class DeleteBy
             cmd.Parameters.AddWithValue("@pcc", ComboBox3.Text)
             cmd.ExecuteNonQuery()
             MsgBox("LANSANIA List under PCC:'" & ComboBox3.Text & "' Successfully Deleted", MsgBoxStyle.Information, "PCC Deleted")
+            conn.Close()
             delMemberOfHhlbyPCCname()
 
 
@@ -160,6 +161,7 @@ Public Class DeleteBy
                 cmd.Parameters.AddWithValue("@names", ComboBox3.Text)
                 cmd.ExecuteNonQuery()
                 MsgBox("'" & ComboBox3.Text & "' Successfully Deleted from PCC  ", MsgBoxStyle.Information, "PCC Deleted")
+                conn.Close()
                 delhhlbyPCCname()
             End If
 
@@ -735,10 +737,9 @@ Public Class DeleteBy
         Dim tbl As New DataTable
         Try
             conns()
-            ' This is a substring match on pcc. A PCC whose name is contained in another PCC's
-            ' name also lists that other PCC's LANSANIA rows.
-            Dim ada As New MySqlDataAdapter("SELECT names,pcc,barangay,purok FROM lansania where pcc LIKE @pcc ORDER BY names ASC", conn)
-            ada.SelectCommand.Parameters.AddWithValue("@pcc", "%" & ComboBox3.Text & "%")
+            ' This is an exact match on pcc, the same match delhhlbyPCCname deletes by.
+            Dim ada As New MySqlDataAdapter("SELECT names,pcc,barangay,purok FROM lansania where pcc = @pcc ORDER BY names ASC", conn)
+            ada.SelectCommand.Parameters.AddWithValue("@pcc", ComboBox3.Text)
             ada.Fill(tbl)
             DataGridView2.DataSource = tbl
 
@@ -756,7 +757,8 @@ Public Class DeleteBy
 
 
         Catch ex As Exception
-
+            DataGridView2.DataSource = Nothing
+            MsgBox(ex.Message)
             Exit Sub
         Finally
             conn.Close()
@@ -772,8 +774,8 @@ Public Class DeleteBy
             ' all listed LANSANIA rows. A member whose pco contains two listed names shows up twice:
             ' with LANSANIA names "A" and "AB", a member whose pco is "AB" matches both patterns and is
             ' listed twice.
+            conns()
             For i As Integer = 0 To DataGridView2.Rows.Count - 1
-                conns()
                 Dim ada As New MySqlDataAdapter("SELECT name,pco,barangay,address FROM full_data_entry where pco LIKE @pco ORDER BY name ASC", conn)
                 ada.SelectCommand.Parameters.AddWithValue("@pco", "%" & DataGridView2.Rows.Item(i).Cells(0).Value & "%")
                 ada.Fill(tbl)
@@ -809,8 +811,8 @@ Public Class DeleteBy
     Private Sub fillistHHLofPCCmember()
         Dim tbl As New DataTable
         Try
+            conns()
             For i As Integer = 0 To DataGridView3.Rows.Count - 1
-                conns()
                 Dim ada As New MySqlDataAdapter("SELECT names,pcc,barangay,purok FROM lansania where pcc LIKE @pcc ORDER BY names ASC", conn)
                 ada.SelectCommand.Parameters.AddWithValue("@pcc", "%" & DataGridView3.Rows.Item(i).Cells(0).Value & "%")
                 ada.Fill(tbl)
@@ -840,15 +842,15 @@ Public Class DeleteBy
         End Try
     End Sub
     ''' <summary>
-    ''' Lists the pco rows whose bcc contains the text in ComboBox3. The first column of the result
-    ''' feeds fillistHHLofPCCmember.
+    ''' Lists the pco rows whose bcc is the text in ComboBox3. The first column of the result
+    ''' feeds fillistHHLofPCCmember and delHhlbyPCCofBCCname.
     ''' </summary>
     Private Sub fillistBccmember()
         Dim tbl As New DataTable
         Try
             conns()
-            Dim ada As New MySqlDataAdapter("SELECT names,bcc,barangay,purok FROM pco where bcc LIKE @bcc ORDER BY names ASC", conn)
-            ada.SelectCommand.Parameters.AddWithValue("@bcc", "%" & ComboBox3.Text & "%")
+            Dim ada As New MySqlDataAdapter("SELECT names,bcc,barangay,purok FROM pco where bcc = @bcc ORDER BY names ASC", conn)
+            ada.SelectCommand.Parameters.AddWithValue("@bcc", ComboBox3.Text)
             ada.Fill(tbl)
             DataGridView3.DataSource = tbl
 
@@ -865,7 +867,8 @@ Public Class DeleteBy
             DataGridView3.DefaultCellStyle.Font = New Font("arial", 12)
 
         Catch ex As Exception
-
+            DataGridView3.DataSource = Nothing
+            MsgBox(ex.Message)
             Exit Sub
         Finally
             conn.Close()

@@ -41,12 +41,16 @@ Public Class DeleteByTests
     <Fact>
     Public Sub PccNameShowsItsLansaniaAndMembersAndDeletesThem()
         Run(Sub()
+                'CARLOS, whose name holds CARL, keeps its LANSANIA BEN and member M5
+                Sql("INSERT INTO pco (names) VALUES ('CARLOS')")
+                Sql("INSERT INTO lansania (names, pcc) VALUES ('BEN', 'CARLOS')")
+                Sql("INSERT INTO full_data_entry (name, pco) VALUES ('M5', 'BEN')")
                 Dim f = Open()
                 Choose(f, "PCC", "CARL")
                 Assert.Equal({"AMY,ANA", "M3,M1,M2"}, {Cells(f.DataGridView2, "names"), Cells(f.DataGridView1, "name")})
                 f.Button1.PerformClick()
                 Assert.Contains("'CARL' Successfully Deleted from PCC  ", Messages)
-                Assert.Equal("CORA ELY M4", Left())
+                Assert.Equal("CARLOS,CORA BEN,ELY M5,M4", Left())
             End Sub)
     End Sub
 
@@ -63,11 +67,14 @@ Public Class DeleteByTests
     <Fact>
     Public Sub BccNameDeletesTheLansaniaUnderItsPccs()
         Run(Sub()
+                'ZEDA, whose name holds ZED, keeps the LANSANIA DAN of its PCC CRIS
+                Sql("INSERT INTO pco (names, bcc) VALUES ('CRIS', 'ZEDA')")
+                Sql("INSERT INTO lansania (names, pcc) VALUES ('DAN', 'CRIS')")
                 Dim f = Open()
                 Choose(f, "BCC", "ZED")
                 f.Button1.PerformClick()
                 Assert.Equal({"LANSANIA List under PCC List of BCC:'ZED' Successfully Deleted"}, Messages)
-                Assert.Equal("CARL,CORA ELY M1,M2,M3,M4", Left())
+                Assert.Equal("CRIS,CARL,CORA DAN,ELY M1,M2,M3,M4", Left())
             End Sub)
     End Sub
 
