@@ -10,7 +10,7 @@
 -- DataTables declare nullable default to NULL.
 
 -- Login users. elpass holds the password as encoded by connsel.Encryptel. lastlogin is text:
--- the login screen stores the literal 'now' there.
+-- the login screen stores the time of the last login there.
 CREATE TABLE IF NOT EXISTS `elusersdb` (
   `id` INT NOT NULL AUTO_INCREMENT,
   `eluser` VARCHAR(255) DEFAULT '',

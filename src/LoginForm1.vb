@@ -76,9 +76,11 @@ Public Class LoginForm1
 
                 Me.Hide()
             End If
+            dr.Close()
+            conn.Close()
             conns()
 
-            cmd = New MySqlCommand("Update elusersdb set lastlogin = 'now' where eluser = @eluser", conn)
+            cmd = New MySqlCommand("Update elusersdb set lastlogin = NOW() where eluser = @eluser", conn)
             cmd.Parameters.AddWithValue("@eluser", UsernameTextBox.Text)
             cmd.ExecuteNonQuery()
 

@@ -26,7 +26,7 @@ Public Class LoginTests
                 Dim shown = Enumerable.Range(1, 23).Where(Function(i) d.Controls("Button" & i).Visible)
                 Assert.Equal(visible, String.Join(" ", shown))
                 Assert.Equal(role = "a0", d.TextBox1.Visible)
-                Assert.Equal("now", Sql("SELECT lastlogin FROM elusersdb WHERE eluser = 'clerk'"))
+                Assert.Equal(0L, Sql("SELECT TIMESTAMPDIFF(MINUTE, lastlogin, NOW()) FROM elusersdb WHERE eluser = 'clerk'"))
                 Dim loginForm = MyProject.Forms.LoginForm1
                 d.Close()
                 Assert.True(loginForm.IsDisposed)
