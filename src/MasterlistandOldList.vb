@@ -39,8 +39,9 @@ Public Class MasterlistandOldList
     End Sub
 
     Private Sub selectbrgy()
+        Dim sCn As MySqlConnection = connectionString.Clone()
         Try
-            Dim adapter As New MySqlDataAdapter("SELECT barangay FROM purok ORDER BY barangay ASC", connectionString)
+            Dim adapter As New MySqlDataAdapter("SELECT barangay FROM purok ORDER BY barangay ASC", sCn)
             Dim table As New DataTable
             adapter.Fill(table)
             ComboBox1.DataSource = table
@@ -55,14 +56,15 @@ Public Class MasterlistandOldList
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly)
         Finally
-            connectionString.Close()
-            connectionString.Dispose()
+            sCn.Close()
+            sCn.Dispose()
 
         End Try
     End Sub
     Private Sub selectpurokfromnew()
+        Dim sCn As MySqlConnection = connectionString.Clone()
         Try
-            Dim adapter As New MySqlDataAdapter("SELECT address FROM full_data where barangay LIKE  @barangay ORDER BY address ASC", connectionString)
+            Dim adapter As New MySqlDataAdapter("SELECT address FROM full_data where barangay LIKE  @barangay ORDER BY address ASC", sCn)
             ' The pattern is wrapped in % on both sides, so this is a substring match: a selected
             ' name that appears inside another barangay name lists both areas' addresses.
             adapter.SelectCommand.Parameters.AddWithValue("@barangay", "%" & ComboBox1.Text & "%")
@@ -77,8 +79,8 @@ Public Class MasterlistandOldList
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly)
         Finally
-            connectionString.Close()
-            connectionString.Dispose()
+            sCn.Close()
+            sCn.Dispose()
 
         End Try
     End Sub
@@ -105,7 +107,7 @@ Public Class MasterlistandOldList
             DataGridView1.Columns(3).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             DataGridView1.DefaultCellStyle.Font = New Font("arial", 12)
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly)
         Finally
             conn.Close()
             conn.Dispose()
@@ -128,7 +130,7 @@ Public Class MasterlistandOldList
             DataGridView2.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             DataGridView2.DefaultCellStyle.Font = New Font("arial", 12)
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly)
         Finally
             conn.Close()
             conn.Dispose()
@@ -154,14 +156,14 @@ Public Class MasterlistandOldList
         End If
         conns()
 
-        ' Each listed row runs its own UPDATE. The name match is also a substring match, so one
-        ' row can move every voter whose name contains that row's name.
+        ' Each listed row runs its own UPDATE, matched on the exact name.
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
-            cmd = New MySqlCommand("Update full_data set address = @address where name LIKE @name", conn)
+            cmd = New MySqlCommand("Update full_data set address = @address where name = @name", conn)
             cmd.Parameters.AddWithValue("@address", Label1.Text)
-            cmd.Parameters.AddWithValue("@name", "%" & DataGridView1.Rows(i).Cells(0).Value & "%")
+            cmd.Parameters.AddWithValue("@name", DataGridView1.Rows(i).Cells(0).Value)
             cmd.ExecuteNonQuery()
         Next
+        conn.Close()
         MsgBox("Successfully Updated", vbInformation, "Update")
         ' Both lists are reloaded because the moved voters now carry the new address.
         selectpurokfromnew()
@@ -235,7 +237,7 @@ Public Class MasterlistandOldList
         Savepurok()
     End Sub
     Private Sub delpurok()
-        If ComboBox1.Text = "" Or ComboBox2.Text = "" Or Label3.Text = "" Then
+        If ComboBox1.Text = "" Or ComboBox2.Text = "" Or Label3.Text = "" Or Label1.Text = "" Or Label1.Text = "Purok Name" Then
             MessageBox.Show("Please Check Input", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -248,6 +250,7 @@ Public Class MasterlistandOldList
             cmd.Parameters.AddWithValue("@purok", Label1.Text)
             cmd.Parameters.AddWithValue("@barangay", ComboBox1.Text)
             cmd.ExecuteNonQuery()
+            conn.Close()
             MsgBox("Successfully Deleted", vbInformation, "Deleted")
             fillistpurokbyBrgy()
         Else

@@ -144,6 +144,8 @@ Public Class MasterListTests
     <Fact>
     Public Sub PurokScreenMovesTheListedVotersToTheClickedPurok()
         Run(Sub()
+                'LIMA, whose name holds LIM, is not listed and stays
+                Sql("INSERT INTO full_data (name, address, barangay) VALUES ('LIMA', 'OTHER', 'BRGY A')")
                 Dim f = PurokScreen()
                 Assert.Equal("BRGY A,P1;BRGY A,P2", Cells(f.DataGridView2))
                 f.ComboBox2.SelectedItem = "OLD"
@@ -151,7 +153,7 @@ Public Class MasterListTests
                 ClickPurok(f, 1)
                 f.Button1.PerformClick()
                 Assert.Contains("Successfully Updated", Messages)
-                Assert.Equal("CRUZ P2,LIM P2,TAN OTHER", Sql("SELECT GROUP_CONCAT(name, ' ', address ORDER BY name) FROM full_data"))
+                Assert.Equal("CRUZ P2,LIM P2,LIMA OTHER,TAN OTHER", Sql("SELECT GROUP_CONCAT(name, ' ', address ORDER BY name) FROM full_data"))
             End Sub)
     End Sub
 
