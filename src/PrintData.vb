@@ -71,7 +71,6 @@ Public Class PrintData
             MsgBox(ex.Message)
         Finally
             connectionString.Close()
-            connectionString.Dispose()
         End Try
     End Sub
 
@@ -100,7 +99,6 @@ Public Class PrintData
             MsgBox(ex.Message)
         Finally
             connectionString.Close()
-            connectionString.Dispose()
         End Try
     End Sub
     Private Sub namepcc()
@@ -126,7 +124,6 @@ Public Class PrintData
             MsgBox(ex.Message)
         Finally
             connectionString.Close()
-            connectionString.Dispose()
         End Try
     End Sub
 
@@ -154,7 +151,6 @@ Public Class PrintData
             MsgBox(ex.Message)
         Finally
             connectionString.Close()
-            connectionString.Dispose()
         End Try
     End Sub
     Private Sub namebgy()
@@ -190,7 +186,6 @@ Public Class PrintData
             MsgBox(ex.Message)
         Finally
             connectionString.Close()
-            connectionString.Dispose()
         End Try
     End Sub
     Private Sub namepurok()
@@ -221,7 +216,6 @@ Public Class PrintData
             MsgBox(ex.Message)
         Finally
             connectionString.Close()
-            connectionString.Dispose()
         End Try
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -268,7 +262,7 @@ Public Class PrintData
     End Sub
     ''' <summary>
     ''' Clearing the text restores the full recruit list. Any exception raised by the reload is
-    ''' discarded.
+    ''' shown to the user.
     ''' </summary>
     Private Sub ComboBox1_SsndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
         Try
@@ -276,6 +270,7 @@ Public Class PrintData
                 alldata()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
