@@ -245,24 +245,29 @@ Public Class UpdateLetterInNames
     ''' </summary>
     Private Sub updater2()
         Dim i As Integer
-        For i = 0 To DataGridView2.Rows.Count - 1
-            ' Each row opens and closes its own connection with no transaction. A failure midway
-            ' leaves the earlier rows already updated.
-            connsel.conns()
-            Dim sCommand As New MySqlCommand(My.Settings.caragavotersdbConnectionString, conn1)
-            sCommand.CommandText = "update pco SET number = @number WHERE names = @names AND barangay = @barangay"
-            ' Cells(6) is the "VN" number and Cells(0) the name, following the column order of the
-            ' lower grid's SELECT.
-            sCommand.Parameters.AddWithValue("@number", DataGridView2.Rows(i).Cells(6).Value)
-            sCommand.Parameters.AddWithValue("@names", DataGridView2.Rows(i).Cells(0).Value)
-            ' The barangay comes from the combo box, not from the row, so the lower grid must
-            ' still hold that barangay's rows.
-            sCommand.Parameters.AddWithValue("@barangay", ComboBox3.Text)
-            sCommand.ExecuteNonQuery()
-            connsel.conclos()
+        Try
+            For i = 0 To DataGridView2.Rows.Count - 1
+                ' Each row opens and closes its own connection with no transaction. A failure midway
+                ' leaves the earlier rows already updated.
+                connsel.conns()
+                Dim sCommand As New MySqlCommand(My.Settings.caragavotersdbConnectionString, conn1)
+                sCommand.CommandText = "update pco SET number = @number WHERE names = @names AND barangay = @barangay"
+                ' Cells(6) is the "VN" number and Cells(0) the name, following the column order of the
+                ' lower grid's SELECT.
+                sCommand.Parameters.AddWithValue("@number", DataGridView2.Rows(i).Cells(6).Value)
+                sCommand.Parameters.AddWithValue("@names", DataGridView2.Rows(i).Cells(0).Value)
+                ' The barangay comes from the combo box, not from the row, so the lower grid must
+                ' still hold that barangay's rows.
+                sCommand.Parameters.AddWithValue("@barangay", ComboBox3.Text)
+                sCommand.ExecuteNonQuery()
+                connsel.conclos()
 
-        Next
-        MsgBox("Successfully Updated", MsgBoxStyle.Information, "Update")
+            Next
+            MsgBox("Successfully Updated", MsgBoxStyle.Information, "Update")
+        Catch ex As Exception
+            connsel.conclos()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 
@@ -334,7 +339,7 @@ Public Class UpdateLetterInNames
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

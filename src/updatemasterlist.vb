@@ -211,7 +211,7 @@ Public Class updatemasterlist
             OpenFileDialog1.InitialDirectory = "C:\Users\Administrator\Documents\2025 caraga\caraga-list of voters\2025\names export"
             OpenFileDialog1.Filter = "txt|*.txt"
             ' Cancelling the dialog leaves TextBox3 unchanged, so the previously chosen path is
-            ' read again. An empty path throws and is caught with no message.
+            ' read again. An empty path throws, and the Catch shows the error.
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 TextBox3.Text = OpenFileDialog1.FileName
             End If
@@ -229,12 +229,12 @@ Public Class updatemasterlist
                     output(idx) = temp(idx).Trim
                 Next
 
-                ' Rows added before a failing line stay in the table, because the empty Catch
-                ' stops the loop without removing them.
+                ' Rows added before a failing line stay in the table, because the Catch stops
+                ' the loop without removing them.
                 table.Rows.Add(output)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
