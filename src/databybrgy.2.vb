@@ -430,11 +430,10 @@ Partial Public Class databybrgy
                 End With
                 Try
                     conn.Open()
-                    ' Int16 holds at most 32767. A larger count throws OverflowException, which is
-                    ' caught below, and Label4 is left unchanged.
-                    Dim UserCnt As Int16 = Convert.ToInt16(MySqlCommand.ExecuteScalar())
+                    ' COUNT(*) comes back as a 64-bit value and is read as one.
+                    Dim UserCnt As Int64 = Convert.ToInt64(MySqlCommand.ExecuteScalar())
                     If CheckBox1.Checked = True Then
-                        ' Same text-to-number arithmetic as the household steps, with an Int16 in
+                        ' Same text-to-number arithmetic as the household steps, with an Int64 in
                         ' place of a Double.
                         Label4.Text = Label4.Text + UserCnt
                     Else

@@ -36,11 +36,10 @@ Partial Public Class databybrgy
             pagingDS2 = New DataSet
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
-            ' CStr on a NULL names value throws InvalidCastException, which the Catch reports, and
-            ' that village's label is left unchanged. Example: 12 rows with one NULL name add
-            ' nothing, not 11 or 12.
+            ' Convert.ToString turns a NULL names value into an empty string, so every row is
+            ' counted. Example: 12 rows with one NULL name add 12.
             data = (From row As DataRow In sTable
-                   Let colA = CStr(row("names"))
+                   Let colA = Convert.ToString(row("names"))
                    Select colA).Count
             num = data
             ' Checked adds the count and unchecked subtracts it, so the label keeps a running
@@ -82,7 +81,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                   Let colA = CStr(row("names"))
+                   Let colA = Convert.ToString(row("names"))
                    Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -115,7 +114,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                   Let colA = CStr(row("names"))
+                   Let colA = Convert.ToString(row("names"))
                    Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -148,7 +147,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -181,7 +180,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -214,7 +213,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -247,7 +246,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -280,7 +279,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -315,7 +314,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -348,7 +347,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -381,7 +380,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -414,7 +413,7 @@ Partial Public Class databybrgy
             dAdapter.Fill(pagingDS2, "pco_table")
             sRecord_Count = pagingDS2.Tables(0).Rows.Count
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -449,10 +448,8 @@ Partial Public Class databybrgy
                 Try
                     db_conn.Open()
 
-                    ' COUNT(*) comes back as a 64-bit value. Convert.ToInt16 throws
-                    ' OverflowException above 32767 rows, and the Catch then leaves Label4
-                    ' unchanged.
-                    Dim iCount As Int16 = Convert.ToInt16(cmd.ExecuteScalar())
+                    ' COUNT(*) comes back as a 64-bit value and is read as one.
+                    Dim iCount As Int64 = Convert.ToInt64(cmd.ExecuteScalar())
                     If CheckBox1.Checked = True Then
                         Label4.Text = CDbl(Label4.Text) + iCount
                     Else
@@ -483,7 +480,7 @@ Partial Public Class databybrgy
             ' The bcc methods fill only sTable and leave pagingDS2 and sRecord_Count as the pco
             ' chain set them.
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -515,7 +512,7 @@ Partial Public Class databybrgy
             dAdapter = New MySqlDataAdapter(sSQL1, conn1)
             dAdapter.Fill(sTable)
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then
@@ -545,7 +542,7 @@ Partial Public Class databybrgy
             dAdapter = New MySqlDataAdapter(sSQL1, conn1)
             dAdapter.Fill(sTable)
             data = (From row As DataRow In sTable
-                    Let colA = CStr(row("names"))
+                    Let colA = Convert.ToString(row("names"))
                     Select colA).Count
             num = data
             If CheckBox1.Checked = True Then

@@ -467,7 +467,7 @@ Partial Public Class databybrgy
         Dim selectString As String
         Dim sqlConnection1 As MySqlConnection
         Dim command As MySqlCommand
-        Dim res As Short
+        Dim res As Long
 
         ' Unlike the later steps, this one counts rows on the server with COUNT(*) instead of
         ' loading every name.
@@ -487,9 +487,8 @@ Partial Public Class databybrgy
 
                 Try
                     sqlConnection1.Open()
-                    ' COUNT(*) comes back as a 64-bit value. Above 32767, ToInt16 throws
-                    ' OverflowException, which the Catch shows, and Label4 stays unchanged.
-                    res = Convert.ToInt16(command.ExecuteScalar)
+                    ' COUNT(*) comes back as a 64-bit value and is read as one.
+                    res = Convert.ToInt64(command.ExecuteScalar)
                     ' When checked, the count is added, and when unchecked it is subtracted. Each
                     ' uncheck must follow a check, or the label drifts by the count on every run.
                     If CheckBox1.Checked = True Then
@@ -536,7 +535,7 @@ Partial Public Class databybrgy
             Dim count = table1.AsEnumerable().Select(Function(x) x("names").ToString()).Count()
 
             ' Converting to Double keeps the label arithmetic numeric, in the same way as the
-            ' Short in alvarhhl.
+            ' Long in alvarhhl.
             Dim canhhl As Double = count
             If CheckBox1.Checked = True Then
                 Label9.Text = Label9.Text + (canhhl)
