@@ -235,8 +235,8 @@ Public Class hhldata
 
     Private Sub clear()
 
-        fillist()
         scrollVal = 0
+        fillist()
         Label3.Text = ""
         purokid.Text = ""
         conclos()
@@ -286,7 +286,8 @@ Public Class hhldata
             DataGridView1.DefaultCellStyle.Font = New Font("arial", 12)
             Dashboard.counters()
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message())
         End Try
         conclos()
         ' The total in Label5 is recounted after every list reload, so it follows each save,

@@ -84,6 +84,18 @@ Public Class HhldataTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SaveAfterNextShowsTheFirstPage()
+        Run(Sub()
+                Dim f = Open()
+                f.Button6.PerformClick()
+                f.names.Text = "ANA"
+                f.bcc.Text = "CARL"
+                f.Button1.PerformClick()
+                Assert.Equal("ANA", f.DataGridView1.Rows(0).Cells("names").Value)
+            End Sub)
+    End Sub
+
     <Theory>
     <InlineData("INSERT INTO lansania (names) VALUES ('ANA')", "ANA", "", "NAME ALREADY IN LANSANIA")>
     <InlineData("INSERT INTO pco (names) VALUES ('ANA')", "ANA", "", "NAME ALREADY IN PCC")>
