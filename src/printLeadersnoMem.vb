@@ -36,7 +36,7 @@ Public Class printLeadersnoMem
     ''' </summary>
     Private Sub a1()
         conns()
-        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, pcc FROM lansania WHERE names NOT IN (SELECT pco FROM full_data_entry GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, pcc FROM lansania WHERE names NOT IN (SELECT pco FROM full_data_entry)", conn)
 
 
         'holds the info
@@ -45,10 +45,13 @@ Public Class printLeadersnoMem
         dataAdapter.SelectCommand = cmd
         table.Clear()
         ' The adapter leaves an already open connection open, so the Close below is still needed.
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         ' Headers are set by position, so they must follow the column order of the SELECT above.
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
@@ -68,7 +71,7 @@ Public Class printLeadersnoMem
     ''' </summary>
     Private Sub a2()
         conns()
-        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, bcc  FROM pco WHERE names NOT IN (SELECT pcc FROM lansania GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, bcc  FROM pco WHERE names NOT IN (SELECT pcc FROM lansania)", conn)
 
 
         'holds the info
@@ -76,10 +79,13 @@ Public Class printLeadersnoMem
         Dim table As New DataTable
         dataAdapter.SelectCommand = cmd
         table.Clear()
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
             .Columns(1).HeaderCell.Value = "Barangay"
@@ -96,7 +102,7 @@ Public Class printLeadersnoMem
     ''' </summary>
     Private Sub a3()
         conns()
-        Dim cmd As New MySqlCommand("SELECT names, barangay, purok FROM bcc WHERE names NOT IN (SELECT bcc FROM pco GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT names, barangay, purok FROM bcc WHERE names NOT IN (SELECT bcc FROM pco)", conn)
 
 
         'holds the info
@@ -104,10 +110,13 @@ Public Class printLeadersnoMem
         Dim table As New DataTable
         dataAdapter.SelectCommand = cmd
         table.Clear()
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
             .Columns(1).HeaderCell.Value = "Barangay"
@@ -123,7 +132,7 @@ Public Class printLeadersnoMem
     ''' </summary>
     Private Sub b1()
         conns()
-        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, pcc FROM lansania WHERE names NOT IN (SELECT name FROM full_data  GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, pcc FROM lansania WHERE names NOT IN (SELECT name FROM full_data)", conn)
 
 
         'holds the info
@@ -131,10 +140,13 @@ Public Class printLeadersnoMem
         Dim table As New DataTable
         dataAdapter.SelectCommand = cmd
         table.Clear()
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
             .Columns(1).HeaderCell.Value = "Barangay"
@@ -147,7 +159,7 @@ Public Class printLeadersnoMem
     End Sub
     Private Sub b2()
         conns()
-        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, bcc  FROM pco WHERE names NOT IN (SELECT name FROM full_data  GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT names, barangay, purok, bcc  FROM pco WHERE names NOT IN (SELECT name FROM full_data)", conn)
 
 
         'holds the info
@@ -155,10 +167,13 @@ Public Class printLeadersnoMem
         Dim table As New DataTable
         dataAdapter.SelectCommand = cmd
         table.Clear()
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
             .Columns(1).HeaderCell.Value = "Barangay"
@@ -171,7 +186,7 @@ Public Class printLeadersnoMem
     End Sub
     Private Sub b3()
         conns()
-        Dim cmd As New MySqlCommand("SELECT names, barangay, purok FROM bcc WHERE names NOT IN (SELECT name FROM full_data  GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT names, barangay, purok FROM bcc WHERE names NOT IN (SELECT name FROM full_data)", conn)
 
 
         'holds the info
@@ -179,10 +194,13 @@ Public Class printLeadersnoMem
         Dim table As New DataTable
         dataAdapter.SelectCommand = cmd
         table.Clear()
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
             .Columns(1).HeaderCell.Value = "Barangay"
@@ -198,7 +216,7 @@ Public Class printLeadersnoMem
     ''' </summary>
     Private Sub b4()
         conns()
-        Dim cmd As New MySqlCommand("SELECT name, barangay, address FROM full_data_entry WHERE name NOT IN (SELECT name FROM full_data  GROUP BY barangay asc)", conn)
+        Dim cmd As New MySqlCommand("SELECT name, barangay, address FROM full_data_entry WHERE name NOT IN (SELECT name FROM full_data)", conn)
 
 
         'holds the info
@@ -206,10 +224,13 @@ Public Class printLeadersnoMem
         Dim table As New DataTable
         dataAdapter.SelectCommand = cmd
         table.Clear()
-        dataAdapter.Fill(table)
-        DataGridView1.DataSource = table
-        'disconnect line
-        conn.Close()
+        Try
+            dataAdapter.Fill(table)
+            DataGridView1.DataSource = table
+            'disconnect line
+        Finally
+            conn.Close()
+        End Try
         With DataGridView1
             .Columns(0).HeaderCell.Value = "Name"
             .Columns(1).HeaderCell.Value = "Barangay"
