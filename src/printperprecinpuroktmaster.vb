@@ -9,6 +9,10 @@ Public Class printperprecinpuroktmaster
         purok1()
     End Sub
 
+    Private Sub printperprecint_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        connectionString.Dispose()
+    End Sub
+
     Private Sub selectbargy2()
         Dim cmd As MySqlDataAdapter
         cmd = New MySqlDataAdapter("SELECT barangay FROM purok ORDER BY barangay ASC", connectionString)
@@ -25,7 +29,6 @@ Public Class printperprecinpuroktmaster
         ComboBox1.DataSource = distinctValuesList
 
         connectionString.Close()
-        connectionString.Dispose()
         MySqlConnection.ClearPool(connectionString)
     End Sub
 
@@ -43,7 +46,6 @@ Public Class printperprecinpuroktmaster
         ComboBox3.DataSource = distinctValuesList
 
         connectionString.Close()
-        connectionString.Dispose()
         MySqlConnection.ClearPool(connectionString)
     End Sub
     Private Sub selectprec()
@@ -66,7 +68,6 @@ Public Class printperprecinpuroktmaster
         ComboBox2.DataSource = distinctValuesList
 
         connectionString.Close()
-        connectionString.Dispose()
         MySqlConnection.ClearPool(connectionString)
     End Sub
 
