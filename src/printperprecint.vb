@@ -62,7 +62,7 @@ Public Class printperprecint
 
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MessageBox.Show("Unable to load report data: " & ex.Message, "Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
