@@ -53,10 +53,9 @@ Public Class printperprecinpuroktmaster
 
         Dim cmd As MySqlDataAdapter
 
-        cmd = New MySqlDataAdapter("SELECT precinct_number FROM full_data WHERE barangay LIKE @barangay ORDER BY precinct_number ASC", connectionString)
-        ' The % on both sides makes this a substring match: "San" matches every barangay
-        ' containing it, and an empty box matches all barangays.
-        cmd.SelectCommand.Parameters.AddWithValue("@barangay", "%" & ComboBox1.Text & "%")
+        cmd = New MySqlDataAdapter("SELECT precinct_number FROM full_data WHERE barangay = @barangay ORDER BY precinct_number ASC", connectionString)
+        ' Only rows of exactly the chosen barangay are matched.
+        cmd.SelectCommand.Parameters.AddWithValue("@barangay", ComboBox1.Text)
         Dim dt As New DataTable()
         cmd.Fill(dt)
         ComboBox2.DataSource = dt

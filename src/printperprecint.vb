@@ -27,9 +27,9 @@ Public Class printperprecint
     End Sub
 
     Private Sub selectprec()
-        Dim da As New MySqlDataAdapter("SELECT precint FROM lansania WHERE barangay LIKE @barangay ORDER BY precint ASC", connectionString)
-        ' The wildcards match any barangay name that contains the selected text.
-        da.SelectCommand.Parameters.AddWithValue("@barangay", "%" & ComboBox1.Text & "%")
+        Dim da As New MySqlDataAdapter("SELECT precint FROM lansania WHERE barangay = @barangay ORDER BY precint ASC", connectionString)
+        ' Only rows of exactly the chosen barangay are matched.
+        da.SelectCommand.Parameters.AddWithValue("@barangay", ComboBox1.Text)
         Dim dt As New DataTable
         da.Fill(dt)
         ComboBox2.DataSource = dt

@@ -9,6 +9,10 @@ Public Class printperprecintmaster
         selectbargy2()
     End Sub
 
+    Private Sub printperprecint_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        connectionString.Dispose()
+    End Sub
+
     Private Sub selectbargy2()
         Dim sqlString2 As String = "SELECT barangay FROM purok ORDER BY barangay ASC"
         Dim adapter2 As New MySqlDataAdapter(sqlString2, connectionString)
@@ -23,15 +27,14 @@ Public Class printperprecintmaster
         ' barangay once.
         ComboBox1.DataSource = distinctValues2
         connectionString.Close()
-        connectionString.Dispose()
         Call MySqlConnection.ClearPool(connectionString)
     End Sub
 
     Private Sub selectprec()
-        Dim sqlString2 As String = "SELECT precinct_number FROM full_data WHERE barangay LIKE @barangay ORDER BY precinct_number ASC"
+        Dim sqlString2 As String = "SELECT precinct_number FROM full_data WHERE barangay = @barangay ORDER BY precinct_number ASC"
         Dim adapter2 As New MySqlDataAdapter(sqlString2, connectionString)
-        ' The % on both sides also matches barangays that merely contain the chosen text.
-        adapter2.SelectCommand.Parameters.AddWithValue("@barangay", "%" & ComboBox1.Text & "%")
+        ' Only rows of exactly the chosen barangay are matched.
+        adapter2.SelectCommand.Parameters.AddWithValue("@barangay", ComboBox1.Text)
         Dim dataTable2 As New DataTable()
         adapter2.Fill(dataTable2)
         ComboBox2.DataSource = dataTable2
@@ -41,7 +44,6 @@ Public Class printperprecintmaster
 
         ComboBox2.DataSource = distinctValues2
         connectionString.Close()
-        connectionString.Dispose()
         Call MySqlConnection.ClearPool(connectionString)
     End Sub
 
