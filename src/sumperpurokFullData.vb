@@ -18,12 +18,11 @@ Public Module sumperpurokFullData
     Private cmd As New MySqlCommand
     Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
-    ''' Closes whatever conn held, also when a step threw before closing it, then builds and opens
-    ''' a new connection. Open throws when the server cannot be reached, and the calling step's
-    ''' Catch then leaves its field unchanged.
+    ''' Builds and opens a new connection on every call, replacing whatever conn held. Each step
+    ''' must close and dispose it before the next step calls this again. Open throws when the
+    ''' server cannot be reached, and the calling step's Catch then leaves its field unchanged.
     ''' </summary>
     Private Sub conns()
-        conn.Close()
         conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub
@@ -63,11 +62,12 @@ Public Module sumperpurokFullData
 
             End If
             ' Closing here, before the next step runs conns, keeps at most one of this
-            ' module's connections open at a time during a run without errors.
+            ' module's connections open at a time during a run.
             conn.Close()
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         ' This call sits after End Try, so the chain reaches the next row even when this step
@@ -99,6 +99,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         ' Each step is called from inside the previous one, so a full run nests eighteen calls
@@ -128,6 +129,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT4full()
@@ -155,6 +157,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT5full()
@@ -182,6 +185,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT6full()
@@ -209,6 +213,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT7full()
@@ -236,6 +241,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT8full()
@@ -263,6 +269,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT9full()
@@ -290,6 +297,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT10full()
@@ -317,6 +325,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT11full()
@@ -344,6 +353,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT12full()
@@ -371,6 +381,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT13full()
@@ -398,6 +409,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT14full()
@@ -425,6 +437,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT15full()
@@ -452,6 +465,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT16full()
@@ -479,6 +493,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT17full()
@@ -506,6 +521,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
         fillistT18full()
@@ -542,6 +558,7 @@ Public Module sumperpurokFullData
             conn.Dispose()
         Catch EX As Exception
         Finally
+            conn.Dispose()
         End Try
 
     End Sub
