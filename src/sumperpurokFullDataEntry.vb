@@ -20,11 +20,10 @@ Module sumperpurokFullDataEntry
     Private dr As MySqlDataReader
     Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
     ''' <summary>
-    ''' Closes the connection before, also when a fill method threw before closing it, then opens a
-    ''' new connection and stores it in the shared conn field.
+    ''' Opens a new connection and stores it in the shared conn field. Each fill method opens its
+    ''' own connection here and closes it before the chained call opens the next one.
     ''' </summary>
     Private Sub conns()
-        conn.Close()
         conn = New MySqlConnection(My.Settings.caragavotersdbConnectionString)
         conn.Open()
     End Sub
@@ -43,8 +42,8 @@ Module sumperpurokFullDataEntry
             ' quotes in either value cannot change the query. Convert.ToString turns an empty cell
             ' (Nothing or DBNull) into an empty string, so the query then counts rows whose
             ' address is an empty string. If the grid has no row at this index, Rows throws. The
-            ' Catch below handles it silently, so the label keeps its earlier text, for example a
-            ' total from the previously chosen village.
+            ' Catch below handles it silently, so the label keeps the 0 that databypurok sets
+            ' before the chain runs.
             da.SelectCommand.Parameters.AddWithValue("@address", Convert.ToString(databypurok.DataGridView1.Rows(0).Cells(0).Value))
             da.SelectCommand.Parameters.AddWithValue("@barangay", databypurok.barangay.Text)
             da.Fill(dt)
@@ -57,10 +56,10 @@ Module sumperpurokFullDataEntry
                 ' When no rows match, the label shows "0".
                 databypurok.r1.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         ' This call sits after End Try, so row 1 is still attempted when anything above failed,
         ' such as a missing grid row or a connection error. Because of this, the whole chain
@@ -82,10 +81,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r2.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         ' The chain continues regardless of this method's outcome, as in every step.
         fillistR3full()
@@ -103,10 +102,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r3.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR4full()
 
@@ -123,10 +122,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r4.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR5full()
 
@@ -143,10 +142,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r5.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR6full()
 
@@ -163,10 +162,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r6.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR7full()
 
@@ -183,10 +182,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r7.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR8full()
 
@@ -203,10 +202,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r8.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR9full()
 
@@ -225,10 +224,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r9.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR10full()
 
@@ -245,10 +244,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r10.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR11full()
 
@@ -265,10 +264,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r11.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR12full()
 
@@ -285,10 +284,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r12.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR13full()
 
@@ -305,10 +304,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r13.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR14full()
 
@@ -325,10 +324,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r14.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR15full()
 
@@ -345,10 +344,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r15.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR16full()
 
@@ -365,10 +364,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r16.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR17full()
 
@@ -385,10 +384,10 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r17.Text = read
             End If
-            conn.Close()
-            conn.Dispose()
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
         fillistR18full()
 
@@ -411,12 +410,12 @@ Module sumperpurokFullDataEntry
                 Dim read = (From row As DataRow In dt Select (row.Field(Of String)(0))).Count
                 databypurok.r18.Text = read
             End If
-            ' Close and Dispose sit inside the Try block after the fill, so they run only when
-            ' every step before them succeeded.
-            conn.Close()
-            conn.Dispose()
+            ' Close and Dispose sit in the Finally block, so they run whether or not every step
+            ' before them succeeded.
         Catch ex As Exception
         Finally
+            conn.Close()
+            conn.Dispose()
         End Try
     End Sub
 End Module
