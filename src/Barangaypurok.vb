@@ -20,7 +20,7 @@ Public Class barangaypurok
     Dim dr As MySqlDataReader
     Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
-    Private Sub hhldata_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub barangaypurok_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         conn.Close()
         conn.Dispose()
         connectionString.Close()
@@ -127,10 +127,10 @@ Public Class barangaypurok
         DataGridView1.DefaultCellStyle.Font = New Font("arial", 12)
         Dashboard.counters()
     End Sub
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.Click
+    Private Sub ComboBox1_Click(sender As Object, e As EventArgs) Handles ComboBox1.Click
 
     End Sub
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.Click
+    Private Sub ComboBox2_Click(sender As Object, e As EventArgs) Handles ComboBox2.Click
 
     End Sub
 
@@ -154,11 +154,11 @@ Public Class barangaypurok
         clear()
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
         fillist()
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox2.TextChanged
+    Private Sub ComboBox2_TextChanged(sender As Object, e As EventArgs) Handles ComboBox2.TextChanged
         fillist()
     End Sub
 
@@ -257,7 +257,7 @@ Public Class barangaypurok
     ''' Setting each combo text fires TextChanged, which refilters the grid, so the barangay is read
     ''' before the first one is set.
     ''' </summary>
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+    Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
             With DataGridView1
                 If e.RowIndex >= 0 Then

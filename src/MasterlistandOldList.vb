@@ -175,7 +175,7 @@ Public Class MasterlistandOldList
         fillistnewlist()
     End Sub
 
-    Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+    Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
         Try
             With DataGridView2
                 Dim cel As Integer
@@ -201,7 +201,7 @@ Public Class MasterlistandOldList
     ''' <summary>
     ''' A double-click applies the move right away, through the same checks as the button.
     ''' </summary>
-    Private Sub DataGridView2_CellContentClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
+    Private Sub DataGridView2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
         Button1.PerformClick()
 
     End Sub

@@ -264,7 +264,7 @@ Public Class PrintData
     ''' Clearing the text restores the full recruit list. Any exception raised by the reload is
     ''' shown to the user.
     ''' </summary>
-    Private Sub ComboBox1_SsndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
         Try
             If ComboBox1.Text = "" Then
                 alldata()

@@ -45,20 +45,20 @@ Public Class hhldata
     ''' also run and fill precint and Label10 from the first item in each list. Setting the barangay
     ''' DataSource in Load starts this same chain.
     ''' </summary>
-    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles purok.SelectedIndexChanged
+    Private Sub purok_SelectedIndexChanged(sender As Object, e As EventArgs) Handles purok.SelectedIndexChanged
         namesugg()
         fillist()
         namesuggbcc()
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles barangay.SelectedIndexChanged
+    Private Sub barangay_SelectedIndexChanged(sender As Object, e As EventArgs) Handles barangay.SelectedIndexChanged
         selectpurok()
         ' This runs after selectpurok, whose purok change has already rebound bcc. It clears the
         ' coordinator that the rebind picked automatically.
         bcc.Text = ""
     End Sub
 
-    Private Sub name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles names.SelectedIndexChanged
+    Private Sub names_SelectedIndexChanged(sender As Object, e As EventArgs) Handles names.SelectedIndexChanged
         conclos()
         selectinfo()
     End Sub
@@ -709,7 +709,7 @@ Public Class hhldata
         conclos()
     End Sub
 
-    Private Sub names_SelectedIndexChanged(sender As Object, e As KeyPressEventArgs) Handles names.KeyPress
+    Private Sub names_KeyPress(sender As Object, e As KeyPressEventArgs) Handles names.KeyPress
         ' Handles KeyPress and turns each typed character in names to upper case.
         e.KeyChar = UCase(e.KeyChar)
     End Sub

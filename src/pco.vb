@@ -17,7 +17,7 @@ Public Class pco
     Dim cmd As MySqlCommand
     Dim dr As MySqlDataReader
     Dim connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
-    Private Sub hhldata_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub pco_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         conclos()
     End Sub
     Private Sub pco_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -39,7 +39,7 @@ Public Class pco
     ''' Changing purok reloads the grid and the name suggestions. Both are filtered by barangay, not
     ''' by purok.
     ''' </summary>
-    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles purok.SelectedIndexChanged
+    Private Sub purok_SelectedIndexChanged(sender As Object, e As EventArgs) Handles purok.SelectedIndexChanged
         fillist()
         namesugg()
 
@@ -48,11 +48,11 @@ Public Class pco
     ''' A new barangay reloads its puroks, and the bcc text is cleared because it belonged to the
     ''' previous barangay.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles barangay.SelectedIndexChanged
+    Private Sub barangay_SelectedIndexChanged(sender As Object, e As EventArgs) Handles barangay.SelectedIndexChanged
         selectpurok()
         bcc.Text = ""
     End Sub
-    Private Sub name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles names.SelectedIndexChanged
+    Private Sub names_SelectedIndexChanged(sender As Object, e As EventArgs) Handles names.SelectedIndexChanged
         selectinfo()
     End Sub
     Private Sub names_KeyDown(sender As Object, e As KeyEventArgs) Handles names.KeyDown
@@ -826,11 +826,11 @@ Public Class pco
         conclos()
 
     End Sub
-    Private Sub names_SelectedIndexChanged(sender As Object, e As KeyPressEventArgs) Handles names.KeyPress
+    Private Sub names_KeyPress(sender As Object, e As KeyPressEventArgs) Handles names.KeyPress
         ' Uppercases each typed character. Pasted or programmatically set text is not changed.
         e.KeyChar = UCase(e.KeyChar)
     End Sub
-    Private Sub bcc_SelectedIndexChanged_1(sender As Object, e As KeyPressEventArgs) Handles bcc.KeyPress
+    Private Sub bcc_KeyPress(sender As Object, e As KeyPressEventArgs) Handles bcc.KeyPress
         e.KeyChar = UCase(e.KeyChar)
     End Sub
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -922,7 +922,7 @@ Public Class pco
 
     End Sub
 
-    Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+    Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
         Try
             bcc.Enabled = True
             With DataGridView2

@@ -106,7 +106,7 @@ Public Class printlistcard2
     ''' Bound to TextChanged, so each keystroke runs four queries. The card-number filter ignores
     ''' area and status.
     ''' </summary>
-    Private Sub tcardno_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tcardno.TextChanged
+    Private Sub tcardno_TextChanged(sender As Object, e As EventArgs) Handles tcardno.TextChanged
         Me.HHLcardTableAdapter.FillByCardNo(Me.caragavotersdbDataSet.HHLcard, tcardno.Text)
         Me.BCCcardTableAdapter.FillByCardno(Me.caragavotersdbDataSet.BCCcard, tcardno.Text)
         Me.PCCcardTableAdapter.FillByCardNo(Me.caragavotersdbDataSet.PCCcard, tcardno.Text)
@@ -118,7 +118,7 @@ Public Class printlistcard2
     ''' <summary>
     ''' Also runs on every keystroke and filters by name alone, ignoring area and status.
     ''' </summary>
-    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.TextChanged
+    Private Sub ComboBox3_TextChanged(sender As Object, e As EventArgs) Handles ComboBox3.TextChanged
         Me.HHLcardTableAdapter.FillByName(Me.caragavotersdbDataSet.HHLcard, ComboBox3.Text)
         Me.BCCcardTableAdapter.FillByName(Me.caragavotersdbDataSet.BCCcard, ComboBox3.Text)
         Me.PCCcardTableAdapter.FillByName(Me.caragavotersdbDataSet.PCCcard, ComboBox3.Text)

@@ -4,12 +4,12 @@ Public Class printperprecinpuroktmaster
     ''' <summary>
     ''' Only barangays and puroks load here. Precincts load once a barangay or purok is chosen.
     ''' </summary>
-    Private Sub printperprecint_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub printperprecinpuroktmaster_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         selectbargy2()
         purok1()
     End Sub
 
-    Private Sub printperprecint_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub printperprecinpuroktmaster_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         connectionString.Dispose()
     End Sub
 

@@ -5,11 +5,11 @@ Imports MySql.Data.MySqlClient
 Public Class printperprecintmaster
     Private connectionString As New MySqlConnection(My.Settings.caragavotersdbConnectionString)
 
-    Private Sub printperprecint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub printperprecintmaster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         selectbargy2()
     End Sub
 
-    Private Sub printperprecint_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub printperprecintmaster_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         connectionString.Dispose()
     End Sub
 

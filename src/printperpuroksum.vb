@@ -33,7 +33,7 @@ Public Class printperpuroksum
     End Sub
 
 
-    Private Sub printperprecint_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub printperpuroksum_Load(sender As Object, e As EventArgs) Handles Me.Load
         selectbargy2()
     End Sub
 

@@ -21,7 +21,7 @@ Public Class updatemasterlist
     ''' ClearAllPools drops the pooled physical connections for every connection string in the
     ''' process, not only the ones this form used.
     ''' </summary>
-    Private Sub hhldata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub updatemasterlist_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         connsel.conn1.Close()
         connsel.conn1.Dispose()
         connectionString.Close()
@@ -482,7 +482,7 @@ Public Class updatemasterlist
         MasterlistandOldList.Show()
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.DoubleClick
+    Private Sub TextBox3_DoubleClick(sender As Object, e As EventArgs) Handles TextBox3.DoubleClick
         importText()
     End Sub
 
