@@ -61,12 +61,10 @@ Public Module sumperpurokFullData
                 databypurok.t1.Text = count
 
             End If
-            ' Closing here, before the next step runs conns, keeps at most one of this
-            ' module's connections open at a time during a run.
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
+            ' Disposing here, before the next step runs conns, keeps at most one of this
+            ' module's connections open at a time during a run.
             conn.Dispose()
         End Try
 
@@ -95,8 +93,6 @@ Public Module sumperpurokFullData
                 databypurok.t2.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -125,8 +121,6 @@ Public Module sumperpurokFullData
                 databypurok.t3.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -153,8 +147,6 @@ Public Module sumperpurokFullData
                 databypurok.t4.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -181,8 +173,6 @@ Public Module sumperpurokFullData
                 databypurok.t5.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -209,8 +199,6 @@ Public Module sumperpurokFullData
                 databypurok.t6.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -237,8 +225,6 @@ Public Module sumperpurokFullData
                 databypurok.t7.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -265,8 +251,6 @@ Public Module sumperpurokFullData
                 databypurok.t8.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -293,8 +277,6 @@ Public Module sumperpurokFullData
                 databypurok.t9.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -321,8 +303,6 @@ Public Module sumperpurokFullData
                 databypurok.t10.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -349,8 +329,6 @@ Public Module sumperpurokFullData
                 databypurok.t11.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -377,8 +355,6 @@ Public Module sumperpurokFullData
                 databypurok.t12.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -405,8 +381,6 @@ Public Module sumperpurokFullData
                 databypurok.t13.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -433,8 +407,6 @@ Public Module sumperpurokFullData
                 databypurok.t14.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -461,8 +433,6 @@ Public Module sumperpurokFullData
                 databypurok.t15.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -489,8 +459,6 @@ Public Module sumperpurokFullData
                 databypurok.t16.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -517,8 +485,6 @@ Public Module sumperpurokFullData
                 databypurok.t17.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
@@ -554,8 +520,6 @@ Public Module sumperpurokFullData
                 databypurok.t18.Text = count
 
             End If
-            conn.Close()
-            conn.Dispose()
         Catch EX As Exception
         Finally
             conn.Dispose()
