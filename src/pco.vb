@@ -8,8 +8,8 @@ Public Class pco
     ''' </summary>
     Dim scrollVal As Integer
     ''' <summary>
-    ''' Shared by fillist and bccfromtable. Previous and Next re-run whichever of the two queries
-    ''' assigned it last, into the "pco_table" member.
+    ''' Assigned by fillist. Previous and Next re-run its query into the "pco_table" member;
+    ''' bccfromtable uses an adapter and DataSet of its own.
     ''' </summary>
     Dim pagingAdapter As MySqlDataAdapter
     Dim pagingDS As DataSet
@@ -363,9 +363,8 @@ Public Class pco
             cmd.ExecuteNonQuery()
             conn1.Close()
 
-            pagingAdapter = New MySqlDataAdapter(cmd)
-            pagingDS = New DataSet
-            pagingDS2 = New DataSet
+            Dim pagingAdapter As New MySqlDataAdapter(cmd)
+            Dim pagingDS As New DataSet
             conn1.Open()
 
             pagingAdapter.Fill(pagingDS, "bccofpcc_table")

@@ -139,6 +139,7 @@ Public Class PcoTests
                 Next
                 Dim f = Open()
                 Assert.Equal(10, f.DataGridView1.Rows.Count)
+                Click(f.DataGridView1, 0)
                 f.Button6.PerformClick()
                 Assert.Equal("K5,K4,K3,K2,K1", Cells(f.DataGridView1, "names"))
                 f.Button5.PerformClick()
