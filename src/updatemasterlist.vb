@@ -86,7 +86,11 @@ Public Class updatemasterlist
         connsel.conn1.Close()
         connsel.conn1.Dispose()
     End Sub
-    Private Sub savedata2()
+    ''' <summary>
+    ''' Inserts every grid row, or with onlyRow the one row that updateall2 did not find, with no
+    ''' message of its own then.
+    ''' </summary>
+    Private Sub savedata2(Optional onlyRow As Integer = -1)
         Try
             Dim sCon As New MySqlConnection
             Dim sComand As New MySqlCommand
@@ -106,7 +110,8 @@ Public Class updatemasterlist
             sCon.Open()
             sComand.Connection = sCon
 
-            For int = 0 To DataGridView1.Rows.Count() - 1
+            For int As Integer = 0 To DataGridView1.Rows.Count() - 1
+                If onlyRow >= 0 And int <> onlyRow Then Continue For
                 sComand.Parameters("@d1").Value = DataGridView1.Rows(int).Cells(0).Value
                 sComand.Parameters("@d2").Value = DataGridView1.Rows(int).Cells(1).Value
                 sComand.Parameters("@d3").Value = DataGridView1.Rows(int).Cells(2).Value
@@ -115,8 +120,9 @@ Public Class updatemasterlist
                 sComand.Parameters("@d6").Value = TextBox1.Text()
                 sComand.ExecuteNonQuery()
             Next
+            sCon.Close()
 
-            MessageBox.Show("Rows saved successfully")
+            If onlyRow < 0 Then MessageBox.Show("Rows saved successfully")
 
         Catch ex As Exception
             MsgBox(ex.Message())
@@ -215,9 +221,8 @@ Public Class updatemasterlist
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 TextBox3.Text = OpenFileDialog1.FileName
             End If
-            ' UTF-7 decoding treats '+' as the start of an encoded run, so text containing '+' can
-            ' decode differently from plain ASCII.
-            Dim lines As String() = System.IO.File.ReadAllLines("" & TextBox3.Text & "", System.Text.Encoding.UTF7)
+            ' Read as UTF-8, the encoding the export below writes.
+            Dim lines As String() = System.IO.File.ReadAllLines("" & TextBox3.Text & "", System.Text.Encoding.UTF8)
 
             For ctr As Integer = 0 To lines.Length - 1
                 ' Each field is trimmed after splitting on '|'. For example, " 12 | Name | Addr "
@@ -374,7 +379,7 @@ Public Class updatemasterlist
                     cmd2.ExecuteNonQuery()
                 Else
                     dr.Close()
-                    Call savedata()
+                    Call savedata2(int)
                 End If
                 connsel.conclos()
             Next
@@ -402,10 +407,10 @@ Public Class updatemasterlist
             For int = 0 To DataGridView1.Rows.Count() - 1
 
                 connsel.conns()
-                ' The lookup uses LIKE '%name%', but the update below matches name exactly. For
-                ' example, "ANA" finds "ANA MARIE" here, yet the UPDATE changes zero rows.
-                cmd = New MySqlCommand("SELECT * FROM full_data where name LIKE  @name", connsel.conn1)
-                cmd.Parameters.AddWithValue("@name", "%" & DataGridView1.Rows(int).Cells(1).Value & "%")
+                ' The lookup matches name exactly, as the update below does, so a name that is not
+                ' found is inserted as its own row.
+                cmd = New MySqlCommand("SELECT * FROM full_data where name = @name", connsel.conn1)
+                cmd.Parameters.AddWithValue("@name", DataGridView1.Rows(int).Cells(1).Value)
                 dr = cmd.ExecuteReader
 
                 If dr.Read Then
@@ -421,7 +426,7 @@ Public Class updatemasterlist
                     cmd2.ExecuteNonQuery()
                 Else
                     dr.Close()
-                    savedata()
+                    savedata(int)
                 End If
             Next
             MessageBox.Show("Rows updated successfully")
@@ -433,7 +438,11 @@ Public Class updatemasterlist
             connsel.conn1.Dispose()
         End Try
     End Sub
-    Private Sub savedata()
+    ''' <summary>
+    ''' Inserts every grid row, or with onlyRow the one row that updateall did not find, with no
+    ''' message of its own then.
+    ''' </summary>
+    Private Sub savedata(Optional onlyRow As Integer = -1)
         Try
 
             Dim sCon As New MySqlConnection
@@ -454,7 +463,8 @@ Public Class updatemasterlist
             sComand.Connection = sCon
             ' Rows inserted before a failing row remain in the table, because the loop is not
             ' wrapped in a transaction.
-            For int = 0 To DataGridView1.Rows.Count() - 1
+            For int As Integer = 0 To DataGridView1.Rows.Count() - 1
+                If onlyRow >= 0 And int <> onlyRow Then Continue For
                 ' Parameters are set by index in the order they were added: grid column 1 goes to
                 ' name (@d1), columns 2 to 5 go to address through precinct_number, the barangay
                 ' comes from ComboBox1, and column 0 goes to number (@d7).
@@ -469,7 +479,8 @@ Public Class updatemasterlist
 
                 sComand.ExecuteNonQuery()
             Next
-            MessageBox.Show("Rows saved successfully")
+            sCon.Close()
+            If onlyRow < 0 Then MessageBox.Show("Rows saved successfully")
 
         Catch ex As Exception
             MsgBox(ex.Message())

@@ -63,12 +63,12 @@ Public Class MasterListTests
     <Fact>
     Public Sub UpdateSetsTheListedVotersDetails()
         Run(Sub()
-                Sql("INSERT INTO full_data (name, address) VALUES ('REYES, LEA', 'OLD')")
+                Sql("INSERT INTO full_data (name, address) VALUES ('REYES, LEA', 'OLD'), ('ANA MARIE', 'OLD')")
                 Dim f = UpdateScreen()
-                ImportText(f, "7|REYES, LEA|P2|1990-01-02|F|0002B")
+                ImportText(f, "8|ANA|P1|1991-03-04|F|0001A", "7|REYES, LEA|P2|1990-01-02|F|0002B")
                 f.Button4.PerformClick()
                 Assert.Contains("Rows updated successfully", Messages)
-                Assert.Equal("P2,1990-01-02,F,0002B", Sql("SELECT CONCAT_WS(',', address, birthday, Gender, precinct_number) FROM full_data"))
+                Assert.Equal("REYES, LEA,P2,1990-01-02,F,0002B;ANA MARIE,OLD,,,;ANA,P1,1991-03-04,F,0001A", Sql("SELECT GROUP_CONCAT(CONCAT_WS(',', name, address, birthday, Gender, precinct_number) ORDER BY id SEPARATOR ';') FROM full_data"))
             End Sub)
     End Sub
 
@@ -112,11 +112,11 @@ Public Class MasterListTests
     Public Sub ExportWritesTheGrid()
         Run(Sub()
                 Dim f = UpdateScreen()
-                ImportText(f, "1|CRUZ|P1|x|M|0001A")
+                ImportText(f, "1|PEÑA+CRUZ|P1|x|M|0001A")
                 f.Button3.PerformClick()
                 Assert.Contains("Data Exported", Messages)
                 Dim lines = IO.File.ReadAllLines(IO.Path.Combine(MySettings.Default.backupFolder, "BACKUPmasterlist1.txt"))
-                Assert.Equal({vbTab & String.Join(vbTab & "|" & vbTab, {"1", "CRUZ", "P1", "x", "M", "0001A"})}, lines)
+                Assert.Equal({vbTab & String.Join(vbTab & "|" & vbTab, {"1", "PEÑA+CRUZ", "P1", "x", "M", "0001A"})}, lines)
             End Sub)
     End Sub
 
