@@ -41,9 +41,8 @@ Public Class printNotRecruits
         Dim mysql As String
 
         ' Matching is by name text, so one enrolled person hides every other row with the same
-        ' name. If any subquery returns a NULL, NOT IN matches nothing and the grid comes back
-        ' empty.
-        mysql = "SELECT name, barangay, address, precinct_number FROM full_data WHERE name NOT IN (SELECT name FROM full_data_entry) AND name NOT IN (SELECT names FROM lansania) AND name NOT IN (SELECT names FROM pco) AND name NOT IN (SELECT names FROM bcc) ORDER BY barangay, address asc"
+        ' name. Each subquery leaves out NULL names, with which NOT IN would match nothing.
+        mysql = "SELECT name, barangay, address, precinct_number FROM full_data WHERE name NOT IN (SELECT name FROM full_data_entry WHERE name IS NOT NULL) AND name NOT IN (SELECT names FROM lansania WHERE names IS NOT NULL) AND name NOT IN (SELECT names FROM pco WHERE names IS NOT NULL) AND name NOT IN (SELECT names FROM bcc WHERE names IS NOT NULL) ORDER BY barangay, address asc"
         cmd = New MySqlCommand(mysql, conn)
         Dim da As MySqlDataAdapter = New MySqlDataAdapter
         Dim dt As DataTable = New DataTable()
@@ -77,7 +76,7 @@ Public Class printNotRecruits
         'listng
         Dim mysql As String
 
-        mysql = "SELECT name, barangay, address, precinct_number FROM full_data WHERE name NOT IN (SELECT names FROM lansania) ORDER BY barangay, purok asc"
+        mysql = "SELECT name, barangay, address, precinct_number FROM full_data WHERE name NOT IN (SELECT names FROM lansania WHERE names IS NOT NULL) ORDER BY barangay, purok asc"
         cmd = New MySqlCommand(mysql, conn)
         Dim da As MySqlDataAdapter = New MySqlDataAdapter
         Dim dt As DataTable = New DataTable()
@@ -107,7 +106,7 @@ Public Class printNotRecruits
         'listng
         Dim mysql As String
 
-        mysql = "SELECT name, barangay, address, precinct_number FROM full_data WHERE name NOT IN (SELECT names FROM pco) ORDER BY barangay, purok asc"
+        mysql = "SELECT name, barangay, address, precinct_number FROM full_data WHERE name NOT IN (SELECT names FROM pco WHERE names IS NOT NULL) ORDER BY barangay, purok asc"
         cmd = New MySqlCommand(mysql, conn)
         Dim da As MySqlDataAdapter = New MySqlDataAdapter
         Dim dt As DataTable = New DataTable()

@@ -86,6 +86,7 @@ Public Class ReportTests
     Public Sub NotRecruitsListsTheVotersOnNoList()
         Run(Sub()
                 People()
+                Sql("INSERT INTO lansania (names) VALUES (NULL)")
                 Dim f = CType(Open(16), printNotRecruits)
                 f.ComboBox1.SelectedItem = "VIEW"
                 Assert.Equal("BEN", Grid(f))
