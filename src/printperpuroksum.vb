@@ -89,7 +89,7 @@ Public Class printperpuroksum
         Try
             conns()
 
-            Dim da As New MySqlDataAdapter("SELECT COUNT(name) as myname FROM full_data  where barangay LIKE @barangay ORDER BY barangay, address ASC", conn)
+            Dim da As New MySqlDataAdapter("SELECT name,birthday,precinct_number,Gender,barangay,address,number FROM full_data  where barangay LIKE @barangay ORDER BY barangay, address ASC", conn)
             da.SelectCommand.Parameters.AddWithValue("@barangay", "%" & ComboBox1.Text & "%")
 
             da.Fill(dt)
